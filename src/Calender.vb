@@ -1,0 +1,194 @@
+Imports System.Data.OleDb
+Imports System.Data.DataTable
+Imports Miterel.BL.InventoryFuncs
+Imports Miterel.BL.Labconfig
+Imports System.DateTime
+
+Partial Public Class calender
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Private WithEvents tmpsrtxt2 As RichTextBox
+
+    ''' <summary>
+    ''' Adds one read-only cell for entry i1 to DataGridView2. Set Label15 (week row) and Label4
+    ''' (weekday column) before calling.
+    ''' </summary>
+    Public Function create_controls1(ByVal i1 As Integer)
+
+        Static flag As Integer = 1
+        Dim T As New RichTextBox
+        ' These are Static, so l and m keep the last cell's position between calls. If no branch
+        ' below matches, the new cell lands on the previous one, or at (0, 0) on the first call.
+        Static l, m As Integer
+        Dim ct As Integer
+
+        AddHandler tmpsrtxt2.Click, AddressOf textboxmonth_click
+
+        ' Names are not checked for uniqueness, so repeating i1 gives two controls with the same
+        ' Name.
+        T.Name = "loanno" & i1.ToString
+        ' The text is copied once; later changes to Label14 do not reach this cell.
+        T.Text = Label14.Text
+        T.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        T.Width = 70
+        T.ReadOnly = True
+        T.Multiline = True
+        T.BackColor = Color.Violet
+        T.BorderStyle = BorderStyle.Fixed3D
+        T.Height = 18
+        ' Only the exact strings "0" to "5" (row) and "0" to "6" (column) match; "01" or " 1"
+        ' falls through. Example: row 1, column 2 gives (230, 80).
+        If Label15.Text = "0" And Label4.Text = "0" Then
+            l = 6
+            m = 6
+        ElseIf Label15.Text = "0" And Label4.Text = "1" Then
+            l = 115
+            m = 6
+
+        ElseIf Label15.Text = "0" And Label4.Text = "2" Then
+            l = 230
+            m = 6
+        ElseIf Label15.Text = "0" And Label4.Text = "3" Then
+            l = 345
+            m = 6
+        ElseIf Label15.Text = "0" And Label4.Text = "4" Then
+            l = 460
+            m = 6
+        ElseIf Label15.Text = "0" And Label4.Text = "5" Then
+            l = 575
+            m = 6
+        ElseIf Label15.Text = "0" And Label4.Text = "6" Then
+            l = 690
+            m = 6
+
+        ElseIf Label15.Text = "1" And Label4.Text = "0" Then
+            l = 6
+            m = 80
+        ElseIf Label15.Text = "1" And Label4.Text = "1" Then
+            l = 115
+            m = 80
+
+        ElseIf Label15.Text = "1" And Label4.Text = "2" Then
+            l = 230
+            m = 80
+        ElseIf Label15.Text = "1" And Label4.Text = "3" Then
+            l = 345
+            m = 80
+
+        ElseIf Label15.Text = "1" And Label4.Text = "4" Then
+            l = 460
+            m = 80
+
+        ElseIf Label15.Text = "1" And Label4.Text = "5" Then
+            l = 575
+            m = 80
+
+        ElseIf Label15.Text = "1" And Label4.Text = "6" Then
+            l = 690
+            m = 80
+
+
+        ElseIf Label15.Text = "2" And Label4.Text = "0" Then
+            l = 6
+            m = 155
+
+        ElseIf Label15.Text = "2" And Label4.Text = "1" Then
+            l = 115
+            m = 155
+
+        ElseIf Label15.Text = "2" And Label4.Text = "2" Then
+            l = 230
+            m = 155
+
+        ElseIf Label15.Text = "2" And Label4.Text = "3" Then
+            l = 345
+            m = 155
+        ElseIf Label15.Text = "2" And Label4.Text = "4" Then
+            l = 460
+            m = 155
+        ElseIf Label15.Text = "2" And Label4.Text = "5" Then
+            l = 575
+            m = 155
+        ElseIf Label15.Text = "2" And Label4.Text = "6" Then
+            l = 690
+            m = 155
+
+        ElseIf Label15.Text = "3" And Label4.Text = "0" Then
+            ' From row 3 the column step drops from 115 to 100 px, and in row 5 to 15 px, so the
+            ' same column has different offsets in different rows.
+            l = 6
+            m = 255
+        ElseIf Label15.Text = "3" And Label4.Text = "1" Then
+            l = 110
+            m = 255
+        ElseIf Label15.Text = "3" And Label4.Text = "2" Then
+            l = 210
+            m = 255
+        ElseIf Label15.Text = "3" And Label4.Text = "3" Then
+            l = 310
+            m = 255
+        ElseIf Label15.Text = "3" And Label4.Text = "4" Then
+            l = 410
+            m = 255
+        ElseIf Label15.Text = "3" And Label4.Text = "5" Then
+            l = 510
+            m = 255
+        ElseIf Label15.Text = "3" And Label4.Text = "6" Then
+            l = 610
+            m = 255
+        ElseIf Label15.Text = "4" And Label4.Text = "0" Then
+            l = 6
+            m = 330
+        ElseIf Label15.Text = "4" And Label4.Text = "1" Then
+            l = 110
+            m = 330
+        ElseIf Label15.Text = "4" And Label4.Text = "2" Then
+            l = 210
+            m = 330
+        ElseIf Label15.Text = "4" And Label4.Text = "3" Then
+            l = 310
+            m = 330
+        ElseIf Label15.Text = "4" And Label4.Text = "4" Then
+            l = 410
+            m = 330
+        ElseIf Label15.Text = "4" And Label4.Text = "5" Then
+            l = 510
+            m = 330
+        ElseIf Label15.Text = "4" And Label4.Text = "6" Then
+            l = 610
+            m = 330
+        ElseIf Label15.Text = "5" And Label4.Text = "0" Then
+            l = 6
+            m = 380
+        ElseIf Label15.Text = "5" And Label4.Text = "1" Then
+            l = 15
+            m = 380
+        ElseIf Label15.Text = "5" And Label4.Text = "2" Then
+            l = 30
+            m = 380
+        ElseIf Label15.Text = "5" And Label4.Text = "3" Then
+            l = 45
+            m = 380
+        ElseIf Label15.Text = "5" And Label4.Text = "4" Then
+            l = 60
+            m = 380
+        ElseIf Label15.Text = "5" And Label4.Text = "5" Then
+            l = 75
+            m = 380
+        ElseIf Label15.Text = "5" And Label4.Text = "6" Then
+            l = 90
+            m = 380
+        End If
+        ' The point is relative to DataGridView2, because the cell is added to its Controls.
+        T.Location = New Point(l, m)
+        DataGridView2.Controls.Add(T)
+        ' ct is never assigned, so create_controls2 always receives 0.
+        create_controls2(ct)
+    End Function
+
+
+End Class
