@@ -190,5 +190,93 @@ Partial Public Class calender
         create_controls2(ct)
     End Function
 
+    Private Sub calender_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        getdate(Today)
+        an(getday(New Date(d.Year, d.Month, 1)))
+        getdata()
+        gettm()
+    End Sub
+
+    ''' <summary>Makes dt's month the one shown.</summary>
+    Sub getdate(ByVal dt As Date)
+        d = dt
+        getmonth()
+    End Sub
+
+    ''' <summary>Shows the month of d: Label10 its number, Label1 and Label11 its year.</summary>
+    Sub getmonth()
+        Label10.Text = d.Month.ToString
+        Label1.Text = d.Year.ToString
+        Label11.Text = Label1.Text
+    End Sub
+
+    ''' <summary>The grid column of a date's weekday: 0 for Sunday to 6 for Saturday.</summary>
+    Function getday(ByVal dt As Date) As Integer
+        Return dt.DayOfWeek
+    End Function
+
+    ''' <summary>Writes the day numbers of the shown month into the grid, day 1 in column col of the first row.</summary>
+    Sub an(ByVal col As Integer)
+        For Each row As DataGridViewRow In DataGridView2.Rows
+            For Each cell As DataGridViewCell In row.Cells
+                cell.Value = Nothing
+            Next
+        Next
+        For day As Integer = 1 To Date.DaysInMonth(d.Year, d.Month)
+            DataGridView2.Rows((col + day - 1) \ 7).Cells((col + day - 1) Mod 7).Value = day
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Draws the shown month's notes from daytab, newest first: up to three boxes a day, then a
+    ''' "more" link. Boxes drawn before are removed first.
+    ''' </summary>
+    Sub getdata()
+        create_controlok(0)
+        Dim col As Integer = getday(New Date(d.Year, d.Month, 1))
+        Dim notes As New DataSet
+        conn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory & "\Welvibex.mdb"
+        conn.Open()
+        Try
+            cmd = New OleDbCommand("select noteno,notetext,perdate from daytab where month1=? and year1=? order by noteno desc", conn)
+            cmd.Parameters.AddWithValue("@month1", d.Month.ToString)
+            cmd.Parameters.AddWithValue("@year1", d.Year.ToString)
+            da = New OleDbDataAdapter(cmd)
+            da.Fill(notes)
+        Finally
+            conn.Close()
+        End Try
+        Dim drawn As New Dictionary(Of Integer, Integer)
+        Dim i As Integer = 0
+        For Each note As DataRow In notes.Tables(0).Rows
+            Dim day As Integer = CInt(note.Item(2))
+            If Not drawn.ContainsKey(day) Then drawn(day) = 0
+            If drawn(day) <= 3 Then
+                Label15.Text = ((col + day - 1) \ 7).ToString
+                Label4.Text = ((col + day - 1) Mod 7).ToString
+                Label16.Text = note.Item(1).ToString
+                Label29.Text = note.Item(0).ToString
+                hieght = drawn(day) * 20
+                If drawn(day) = 3 Then Label31.Text = "k"
+                i += 1
+                create_controlss(i)
+                drawn(day) += 1
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Removes the note boxes and "more" links drawn on the grid.</summary>
+    Sub create_controlok(ByVal n As Integer)
+        For Each box In DataGridView2.Controls.OfType(Of Control)().Where(Function(ctl) TypeOf ctl Is RichTextBox Or TypeOf ctl Is LinkLabel).ToList()
+            DataGridView2.Controls.Remove(box)
+            box.Dispose()
+        Next
+    End Sub
+
+    ''' <summary>After a change the "more" list is out of date: it is hidden until a link is clicked again.</summary>
+    Sub gettm()
+        ListBox1.Visible = False
+        DataGridView2.Refresh()
+    End Sub
 
 End Class

@@ -9,5 +9,5 @@ Module Connection
     ''' <summary>
     ''' Built once from the fields above; changing them later won't update this string.
     ''' </summary>
-    Public ConnectionStr As String = "Data Source=" & Server & ";Initial Catalog=" & Database & ";User Id=" & Uid & ";pwd=" & Pwd & ";Network Library=" & netLib & ";"
+    Public ConnectionStr As String = "Data Source=tcp:" & Server & ";Initial Catalog=" & Database & ";User Id=" & Uid & ";pwd=" & Pwd & ";"
 End Module

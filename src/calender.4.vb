@@ -182,6 +182,7 @@ Partial Public Class calender
     Private WithEvents link1 As LinkLabel
     Private Sub lin_click(ByVal sender As Object, ByVal e As System.EventArgs)
         Me.ListBox1.Items.Clear()
+        Me.ListBox2.Items.Clear()
         Dim c As Integer
         ' The clicked link is kept in link1 after the handler returns.
         link1 = DirectCast(sender, LinkLabel)

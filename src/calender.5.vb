@@ -29,7 +29,7 @@ Partial Public Class calender
     ''' Saves the note typed in RichTextBox1. In "editmonth" mode it updates or deletes the clicked
     ''' note; otherwise it inserts a new note for the selected grid cell.
     ''' </summary>
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         If strOp = "editmonth" Then
             ' The database file is resolved against the current working directory, not the
             ' executable's folder.
@@ -147,14 +147,14 @@ Partial Public Class calender
         gettm()
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         Panel1.SendToBack()
     End Sub
 
     Private Sub DataGridView2_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
     End Sub
 
-    Private Sub DataGridView2_CellMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+    Private Sub DataGridView2_CellMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView2.CellMouseClick
 
         txtrow.Text = Me.DataGridView2.CurrentRow.Index
         txtcolumn.Text = Me.DataGridView2.CurrentCell.ColumnIndex
@@ -180,7 +180,7 @@ Partial Public Class calender
         Panel1.BringToFront()
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
 
         Dim i As Integer
 
@@ -217,7 +217,7 @@ Partial Public Class calender
         End If
     End Sub
 
-    Private Sub ListBox1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ListBox1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox1.DoubleClick
         ' This fails if nothing is selected, because SelectedItem is then Nothing.
         strOp = "editlist"
         RichTextBox1.Text = ListBox1.SelectedItem.ToString
@@ -225,7 +225,7 @@ Partial Public Class calender
         Panel1.BringToFront()
     End Sub
 
-    Private Sub MonthCalendar1_DateSelected(ByVal sender As Object, ByVal e As System.Windows.Forms.DateRangeEventArgs)
+    Private Sub MonthCalendar1_DateSelected(ByVal sender As Object, ByVal e As System.Windows.Forms.DateRangeEventArgs) Handles MonthCalendar1.DateSelected
         Dim m1 As Integer
         m1 = MonthCalendar1.SelectionStart.Month
         Dim i As Integer
@@ -251,11 +251,11 @@ Partial Public Class calender
 
     End Sub
 
-    Private Sub MonthCalendar1_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MonthCalendar1_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MonthCalendar1.Validated
         Label32.Text = MonthCalendar1.SelectionEnd.Month.ToString
     End Sub
 
-    Private Sub VScrollBar2_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs)
+    Private Sub VScrollBar2_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles VScrollBar2.Scroll
         Dim total As Integer
         total = VScrollBar2.Value
         ' The grid's top edge is placed at 3 minus the scroll value. For example, a value of 40
@@ -263,7 +263,7 @@ Partial Public Class calender
         DataGridView2.Location = New Point(-1, -total + 3)
     End Sub
 
-    Private Sub VScrollBar2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub VScrollBar2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles VScrollBar2.ValueChanged
         Dim x As Integer = DataGridView2.Location.X
         Dim y As Integer = DataGridView2.Location.Y
         Dim total As Integer

@@ -6,7 +6,7 @@ Module mainModule
     ''' </summary>
     Public parent_form As New parent
 
-    Public main_form As New mainform
+    Public main_form As mainform = My.Forms.mainform
     Public importlead_form As New importlead
     Public login_name As String = ""
     Public home_form As New home
@@ -90,6 +90,7 @@ Module mainModule
     Public xlapp As Excel.Application
     Public xlbook As Excel.Application
     Public login_flag As Boolean
+    Public timer_en As Boolean
     Public Sub getdata()
 
     End Sub

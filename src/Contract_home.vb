@@ -1,0 +1,3 @@
+Public Class Contract_home
+
+End Class

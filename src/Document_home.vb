@@ -1,0 +1,3 @@
+Public Class Document_home
+
+End Class

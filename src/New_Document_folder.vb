@@ -1,0 +1,3 @@
+Public Class New_Document_folder
+
+End Class

@@ -1,0 +1,3 @@
+Public Class New_Doument2
+
+End Class

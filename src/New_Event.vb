@@ -1,0 +1,3 @@
+Public Class New_Event
+
+End Class

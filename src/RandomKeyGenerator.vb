@@ -1,0 +1,3 @@
+Public Class RandomKeyGenerator
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Register
+
+End Class

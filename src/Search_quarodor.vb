@@ -1,0 +1,3 @@
+Public Class Search_quarodor
+
+End Class

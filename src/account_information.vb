@@ -1,0 +1,3 @@
+Public Class account_information
+
+End Class

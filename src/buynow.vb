@@ -1,0 +1,3 @@
+Public Class buynow
+
+End Class

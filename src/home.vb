@@ -1,0 +1,3 @@
+Public Class home
+
+End Class

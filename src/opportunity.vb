@@ -1,0 +1,3 @@
+Public Class opportunity
+
+End Class

@@ -1,0 +1,3 @@
+Public Class parent
+
+End Class

@@ -1,0 +1,3 @@
+Public Class salesorder
+
+End Class

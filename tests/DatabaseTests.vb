@@ -1,0 +1,20 @@
+Public Class DatabaseTests
+    <Fact>
+    Public Sub CreateFastSavesTheLeadAndProposesTheNextNumber()
+        OnFreshDatabase(Sub()
+                            LogIn()
+                            Navigate(main_form.Button_leads)
+                            Dim screen = lead_hom
+                            Assert.Equal("1", screen.txtfn.Text)
+                            screen.txtln.Text = "Smith"
+                            screen.txtcom.Text = "Acme"
+                            screen.txtph.Text = "Active"
+                            screen.txtmail.Text = "Spring"
+                            Dismissing(Sub() screen.Button7.PerformClick())
+                            Dim rows = Query("select LeadNo, LastName, Company, campaign from LEAD")
+                            Assert.Equal(1, rows.Rows.Count)
+                            Assert.Equal("Acme", rows.Rows(0)("Company"))
+                            Assert.Equal("2", screen.txtfn.Text)
+                        End Sub)
+    End Sub
+End Class

@@ -1,0 +1,148 @@
+Imports System.Collections.Concurrent
+Imports System.Threading
+Imports Mono.Data.Sqlite
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' What the tests share: one thread for every form (the program's screens live in mainModule and
+''' outlast a test), a fresh database from the schema for each test, and a helper that closes the
+''' program's message boxes and hands back what they said.
+''' </summary>
+Public Module Helpers
+    Private ReadOnly work As New BlockingCollection(Of Action)
+    Private ReadOnly folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "miterel-tests-" & Process.GetCurrentProcess().Id)
+    Public Messages As New List(Of String)
+
+    Private ReadOnly uiThread As Thread = StartUiThread()
+
+    Private Function StartUiThread() As Thread
+        Dim t As New Thread(Sub()
+                                For Each item In work.GetConsumingEnumerable()
+                                    item()
+                                Next
+                            End Sub)
+        t.IsBackground = True
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        Return t
+    End Function
+
+    ''' <summary>Runs a test's body on the forms' thread with a fresh database as welvibex.mdb in the current directory.</summary>
+    Public Sub OnFreshDatabase(ByVal body As Action)
+        Dim failure As Exception = Nothing
+        Using finished As New ManualResetEventSlim
+            work.Add(Sub()
+                         Try
+                             Fresh()
+                             Messages.Clear()
+                             body()
+                         Catch ex As Exception
+                             failure = ex
+                         Finally
+                             finished.Set()
+                         End Try
+                     End Sub)
+            If Not finished.Wait(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("the test did not finish")
+        End Using
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>Drops every table and makes them again from the schema, in one folder for the whole run.</summary>
+    Private Sub Fresh()
+        IO.Directory.CreateDirectory(folder)
+        IO.Directory.SetCurrentDirectory(folder)
+        Using conn As New SqliteConnection("Data Source=" & IO.Path.Combine(folder, "welvibex.mdb") & ";Version=3;Journal Mode=WAL;Default Timeout=10;")
+            conn.Open()
+            Dim tables As New List(Of String)
+            Using cmd As New SqliteCommand("select name from sqlite_master where type='table' and name not like 'sqlite_%'", conn)
+                Using r = cmd.ExecuteReader()
+                    While r.Read()
+                        tables.Add(r.GetString(0))
+                    End While
+                End Using
+            End Using
+            Dim script As String = String.Join("", tables.Select(Function(t) "DROP TABLE [" & t & "];")) &
+                IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "welvibex.sql"))
+            Using cmd As New SqliteCommand("PRAGMA busy_timeout=10000;" & script, conn)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>Rows of a query on the current database, read apart from the program.</summary>
+    Public Function Query(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
+        Using conn As New SqliteConnection("Data Source=" & IO.Path.Combine(folder, "welvibex.mdb") & ";Version=3;Journal Mode=WAL;Default Timeout=10;")
+            conn.Open()
+            Using cmd As New SqliteCommand(sql, conn)
+                For Each v In values
+                    cmd.Parameters.Add(New SqliteParameter() With {.Value = v})
+                Next
+                Dim table As New DataTable
+                Using r = cmd.ExecuteReader()
+                    table.Load(r)
+                End Using
+                Return table
+            End Using
+        End Using
+    End Function
+
+    Public Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
+        Using conn As New SqliteConnection("Data Source=" & IO.Path.Combine(folder, "welvibex.mdb") & ";Version=3;Journal Mode=WAL;Default Timeout=10;")
+            conn.Open()
+            Using cmd As New SqliteCommand("PRAGMA busy_timeout=10000;" & sql, conn)
+                For Each v In values
+                    cmd.Parameters.Add(New SqliteParameter() With {.Value = v})
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Runs an action that may show message boxes: each is closed as it opens and its text kept in
+    ''' Messages, so the test goes on as a user who pressed OK.
+    ''' </summary>
+    Public Sub Dismissing(ByVal action As Action)
+        Dim closer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler closer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                        If f.GetType().Name = "MessageBoxForm" Then
+                                            Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                            Messages.Add(CStr(field.GetValue(f)))
+                                            f.Close()
+                                        End If
+                                    Next
+                                End Sub
+        closer.Start()
+        Try
+            action()
+        Finally
+            closer.Stop()
+            closer.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>Lets the forms handle what is queued for them (Load on Show, timer ticks).</summary>
+    Public Sub Pump()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Shows the start window and logs in with the stored login, as a user would.</summary>
+    Public Sub LogIn()
+        main_form.Show()
+        Pump()
+        main_form.uidtxt.Text = "admin"
+        main_form.pwdtxt.Text = "admin"
+        Dismissing(Sub() main_form.Button_login.PerformClick())
+        Pump()
+    End Sub
+
+    ''' <summary>Clicks a button of the start window's navigation and lets the screen load.</summary>
+    Public Sub Navigate(ByVal button As Button)
+        Dismissing(Sub()
+                       button.PerformClick()
+                       Pump()
+                   End Sub)
+    End Sub
+End Module
