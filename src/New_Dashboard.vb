@@ -40,7 +40,21 @@ Public Class New_Dashboard
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
+        Try
+            db = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory & "\welvibex.mdb;User Id=;Password=;")
+            adp = New OleDbDataAdapter("select * from dashboard", db)
+            Dim bld As New OleDbCommandBuilder(adp)
+            bld.QuotePrefix = "["
+            bld.QuoteSuffix = "]"
+            ds1.Clear()
+            adp.Fill(ds1, "data")
+            ComboBox3.Items.Clear()
+            For Each row As DataRow In ds1.Tables("data").Rows
+                ComboBox3.Items.Add(row.Item(1).ToString)
+            Next
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

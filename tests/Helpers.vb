@@ -132,6 +132,7 @@ Public Module Helpers
     Public Sub LogIn()
         main_form.Show()
         Pump()
+        If main_form.GroupPanel1.Visible Then SignOut()
         main_form.uidtxt.Text = "admin"
         main_form.pwdtxt.Text = "admin"
         Dismissing(Sub() main_form.Button_login.PerformClick())
@@ -144,5 +145,11 @@ Public Module Helpers
                        button.PerformClick()
                        Pump()
                    End Sub)
+    End Sub
+
+    ''' <summary>Logout's Yes, from the start window's Logout button.</summary>
+    Public Sub SignOut()
+        Navigate(main_form.Button_logout)
+        Dismissing(Sub() log.Button3.PerformClick())
     End Sub
 End Module
