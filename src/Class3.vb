@@ -295,6 +295,22 @@ Public Class Class3
         End Try
     End Function
 
+    ''' <summary>
+    ''' The number to propose for a new row: the first column of the last row that sql returns, plus
+    ''' one, or 1 when it returns none.
+    ''' </summary>
+    Public Function nextnumber(ByVal sql As String) As String
+        Dim db As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory & "\welvibex.mdb;User Id=;Password=;")
+        Dim ds As New DataSet
+        Dim da As New OleDbDataAdapter(sql, db)
+        da.Fill(ds)
+        Dim z As Integer = ds.Tables(0).Rows.Count
+        If z = 0 Then
+            Return "1"
+        End If
+        Return (Integer.Parse(ds.Tables(0).Rows(z - 1).Item(0)) + 1).ToString
+    End Function
+
     Private Sub Class3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub

@@ -1,11 +1,9 @@
-Imports System.Data.OleDb
-
 ''' <summary>
 ''' The contracts home: Txtaccno shows the next ContractNo, which the Contract form takes as the
 ''' new contract's number; completeopp lists the contracts.
 ''' </summary>
 Public Class Contract_home
-    Dim db As New OleDbConnection
+    Dim obj As New Class3
     Dim contracts As completeopp
 
     Private Sub Contract_home_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -15,16 +13,7 @@ Public Class Contract_home
     ''' <summary>The next contract number: the last ContractNo plus one, or 1 when there is none.</summary>
     Sub getdata()
         Try
-            db = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory & "\welvibex.mdb;User Id=;Password=;")
-            Dim ds As New DataSet
-            Dim da As New OleDbDataAdapter("select ContractNo from CONTRACT order by ContractNo", db)
-            da.Fill(ds, "CONTRACT")
-            Dim z As Integer = ds.Tables(0).Rows.Count
-            If z = 0 Then
-                Txtaccno.Text = 1
-            Else
-                Txtaccno.Text = (Integer.Parse(ds.Tables(0).Rows(z - 1).Item(0)) + 1).ToString
-            End If
+            Txtaccno.Text = obj.nextnumber("select ContractNo from CONTRACT order by ContractNo")
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

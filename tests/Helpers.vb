@@ -152,4 +152,25 @@ Public Module Helpers
         Navigate(main_form.Button_logout)
         Dismissing(Sub() log.Button3.PerformClick())
     End Sub
+
+    ''' <summary>Picks an entry of a combo box so that its SelectedIndexChanged runs even when it was picked before.</summary>
+    Public Sub Choose(ByVal combo As ComboBox, ByVal index As Integer)
+        Dismissing(Sub()
+                       combo.SelectedIndex = -1
+                       combo.SelectedIndex = index
+                       Pump()
+                   End Sub)
+    End Sub
+
+    ''' <summary>The values of one column of a grid, row by row.</summary>
+    Public Function Column(ByVal grid As DataGridView, ByVal index As Integer) As List(Of String)
+        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells(index).Value)).ToList()
+    End Function
+
+    ''' <summary>Ticks the check box of the grid row whose cell in column keyColumn holds key, and only that row.</summary>
+    Public Sub Tick(ByVal grid As DataGridView, ByVal keyColumn As Integer, ByVal key As String)
+        For Each r As DataGridViewRow In grid.Rows
+            r.Cells(0).Value = (Convert.ToString(r.Cells(keyColumn).Value) = key)
+        Next
+    End Sub
 End Module
