@@ -187,8 +187,8 @@ Partial Public Class calender
         ' The clicked link is kept in link1 after the handler returns.
         link1 = DirectCast(sender, LinkLabel)
         Dim a As Integer
-        ' Month and year come from today's date, not from the month on display. Only the day comes
-        ' from Label8.
+        ' Month and year come from today's date, not from the month on display. The day is the one
+        ' in the link's cell.
         Dim d As Date = Today
         Label10.Text = d.Month
         Label11.Text = d.Year
@@ -328,6 +328,7 @@ Partial Public Class calender
             c = 5
         End If
 
+        Label8.Text = DataGridView2.Rows(c).Cells(a).Value.ToString
         Me.ListBox1.Visible = True
         ' Builds an unpadded month/day/year text, such as "3/7/2024". It is matched as text
         ' against notedate, so stored dates must use the same form.

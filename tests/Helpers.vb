@@ -173,4 +173,12 @@ Public Module Helpers
             r.Cells(0).Value = (Convert.ToString(r.Cells(keyColumn).Value) = key)
         Next
     End Sub
+
+    ''' <summary>Raises one of a control's protected On... events, as a click or a pick by the user would.</summary>
+    Public Sub Raise(ByVal target As Control, ByVal eventMethod As String, ByVal args As EventArgs)
+        Dismissing(Sub()
+                       target.GetType().GetMethod(eventMethod, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, New Object() {args})
+                       Pump()
+                   End Sub)
+    End Sub
 End Module
