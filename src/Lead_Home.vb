@@ -366,8 +366,8 @@ Public Class Lead_Home
                 ' This fills the campaign picker used for campaign-wise views.
                 objDataAdapter.Fill(objDataTable)
                 'then attach the DataTable as the ComboBox1 data source, as well as its DisplayMember
-                Me.ComboBox1.DataSource = objDataTable
                 Me.ComboBox1.DisplayMember = "CampaignName"
+                Me.ComboBox1.DataSource = objDataTable
 
             Catch ex As Exception
                 MsgBox(ex.Message)
