@@ -160,9 +160,9 @@ Public Class Class3
         com.Connection = db
         com.CommandText = user_name
         da.SelectCommand = com
-        ' ds1 is shared by the class. Every call clears and refills the same DataSet, so a DataSet
-        ' returned earlier shows the newest results.
-        ds1.Clear()
+        ' ds1 is shared by the class. Every call resets and refills the same DataSet, so a DataSet
+        ' returned earlier shows the newest results, with only the newest query's columns.
+        ds1.Reset()
         da.Fill(ds1, "data")
 
         Return ds1
@@ -184,7 +184,7 @@ Public Class Class3
             com.Connection = db
             com.CommandText = user_name
             da.SelectCommand = com
-            ds1.Clear()
+            ds1.Reset()
             da.Fill(ds1, "data")
             ' When no rows come back, the message is shown and the function returns Nothing, so
             ' callers must check for Nothing.
@@ -244,7 +244,7 @@ Public Class Class3
             com.Connection = db
             com.CommandText = user_name
             da.SelectCommand = com
-            ds1.Clear()
+            ds1.Reset()
             da.Fill(ds1, "data")
             If ds1.Tables("data").Rows.Count > 0 Then
                 Return ds1.Tables("data")

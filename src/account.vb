@@ -776,14 +776,14 @@ Public Class account
                             mainModule.New_Account_form.Txtsiccode.Text = reader(14).ToString
                             mainModule.New_Account_form.Txtemploy.Text = reader(15).ToString
                             mainModule.New_Account_form.txtbillstreet.Text = reader(16).ToString
-                            mainModule.New_Account_form.txtbillcity.Text = reader(17).ToString
-                            mainModule.New_Account_form.txtbstate.Text = reader(18).ToString
-                            mainModule.New_Account_form.txtbzip.Text = reader(19).ToString
-                            mainModule.New_Account_form.txtbcountry.Text = reader(20).ToString
-                            mainModule.New_Account_form.txtsstreet.Text = reader(21).ToString
-                            mainModule.New_Account_form.txtscity.Text = reader(22).ToString
-                            mainModule.New_Account_form.txtsstate.Text = reader(23).ToString
-                            mainModule.New_Account_form.txtszip.Text = reader(24).ToString
+                            mainModule.New_Account_form.txtbillcity.Text = reader(18).ToString
+                            mainModule.New_Account_form.txtbstate.Text = reader(20).ToString
+                            mainModule.New_Account_form.txtbzip.Text = reader(22).ToString
+                            mainModule.New_Account_form.txtbcountry.Text = reader(24).ToString
+                            mainModule.New_Account_form.txtsstreet.Text = reader(17).ToString
+                            mainModule.New_Account_form.txtscity.Text = reader(19).ToString
+                            mainModule.New_Account_form.txtsstate.Text = reader(21).ToString
+                            mainModule.New_Account_form.txtszip.Text = reader(23).ToString
                             mainModule.New_Account_form.txtscountry.Text = reader(25).ToString
                             mainModule.New_Account_form.txtdescr.Text = reader(26).ToString
                         End While

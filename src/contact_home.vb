@@ -1025,11 +1025,11 @@ Public Class contact_home
                     ' Stored as text in the current culture's short date format.
                     com1.Parameters.AddWithValue("@DeleteDate", Today.Date.ToShortDateString)
                     com1.ExecuteNonQuery()
-                    ' Cells 1–27 are copied by position. This needs at least 27 bound columns in
+                    ' Cells 1–28 are copied by position. This needs at least 28 bound columns in
                     ' CONTACT's order to match this list; fewer columns make Cells(n) throw.
-                    com1 = New OleDb.OleDbCommand("insert into CONTACT_HOME(ContactNo,FirstName,LastName,AccountName,Title,Department,ReportTo,Lead,Phone,Mobile,FaxNo,EmailId,MailingStreet,MailingCity,MailingState,MailingZip,MailingCountry,OtherStreet,OtherCity,OtherState,OtherZip,OtherCountry,Description,Birthdate,Assistants,OtherPhone,HomePhone) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", db)
+                    com1 = New OleDb.OleDbCommand("insert into CONTACT_HOME(ContactNo,FirstName,LastName,AccountName,Title,Department,ReportTo,Lead,Phone,Mobile,FaxNo,EmailId,MailingStreet,MailingCity,MailingState,MailingZip,MailingCountry,OtherStreet,OtherCity,OtherState,OtherZip,OtherCountry,Description,Birthdate,Assistants,AssistantPhone,OtherPhone,HomePhone) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", db)
                     ' "& """ turns a null cell into an empty string before it is stored.
-                    For n As Integer = 1 To 27
+                    For n As Integer = 1 To 28
                         com1.Parameters.AddWithValue("@p" & n, dgr.Cells(n).Value & "")
                     Next
                     com1.ExecuteNonQuery()
@@ -1159,10 +1159,11 @@ Public Class contact_home
                                 New_contact.oztxt.Text = reader(20).ToString
                                 New_contact.ocntxt.Text = reader(21).ToString
                                 New_contact.destxt.Text = reader(22).ToString
-                                New_contact.mztxt.Text = reader(23).ToString
+                                New_contact.dtp1.Text = reader(23).ToString
                                 New_contact.asstxt.Text = reader(24).ToString
-                                New_contact.hptxt.Text = reader(25).ToString
-                                New_contact.optxt.Text = reader(26).ToString
+                                New_contact.TextBox1.Text = reader(25).ToString
+                                New_contact.hptxt.Text = reader(26).ToString
+                                New_contact.optxt.Text = reader(27).ToString
 
                             Loop
                         ElseIf ComboBox5.SelectedIndex = 1 Then
@@ -1191,10 +1192,11 @@ Public Class contact_home
                                 New_contact.oztxt.Text = reader(20).ToString
                                 New_contact.ocntxt.Text = reader(21).ToString
                                 New_contact.destxt.Text = reader(22).ToString
-                                New_contact.mztxt.Text = reader(23).ToString
+                                New_contact.dtp1.Text = reader(23).ToString
                                 New_contact.asstxt.Text = reader(24).ToString
-                                New_contact.hptxt.Text = reader(25).ToString
-                                New_contact.optxt.Text = reader(26).ToString
+                                New_contact.TextBox1.Text = reader(25).ToString
+                                New_contact.hptxt.Text = reader(26).ToString
+                                New_contact.optxt.Text = reader(27).ToString
 
                             Loop
                         End If
