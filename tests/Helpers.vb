@@ -164,7 +164,7 @@ Public Module Helpers
 
     ''' <summary>The values of one column of a grid, row by row.</summary>
     Public Function Column(ByVal grid As DataGridView, ByVal index As Integer) As List(Of String)
-        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells(index).Value)).ToList()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) Convert.ToString(r.Cells(index).Value)).ToList()
     End Function
 
     ''' <summary>Ticks the check box of the grid row whose cell in column keyColumn holds key, and only that row.</summary>
@@ -181,4 +181,21 @@ Public Module Helpers
                        Pump()
                    End Sub)
     End Sub
+
+    ''' <summary>Runs an export and gives back the lines the Excel stand-in wrote under Excel_Reports.</summary>
+    Public Function Exported(ByVal export As Action) As String()
+        Dim folder = IO.Path.Combine(IO.Directory.GetCurrentDirectory(), "Excel_Reports", "disposition")
+        If IO.Directory.Exists(folder) Then IO.Directory.Delete(folder, True)
+        Dismissing(export)
+        Return IO.File.ReadAllLines(Assert.Single(IO.Directory.GetFiles(folder, "*.xls")))
+    End Function
+
+    ''' <summary>Adds a row to a table, values in column order, the rest left empty.</summary>
+    Public Sub Row(ByVal table As String, ByVal ParamArray values() As Object)
+        Execute("insert into " & table & " values (" & String.Join(",", values.Select(Function(v) "?")) & String.Concat(Enumerable.Repeat(",''", ColumnCount(table) - values.Length)) & ")", values)
+    End Sub
+
+    Private Function ColumnCount(ByVal table As String) As Integer
+        Return Query("select * from " & table & " limit 0").Columns.Count
+    End Function
 End Module
