@@ -5,6 +5,7 @@ Public Class DatabaseTests
                             LogIn()
                             Navigate(main_form.Button_leads)
                             Dim screen = lead_hom
+                            Raise(screen.Label7, "OnClick", EventArgs.Empty)
                             Assert.Equal("1", screen.txtfn.Text)
                             screen.txtln.Text = "Smith"
                             screen.txtcom.Text = "Acme"
