@@ -90,11 +90,11 @@ Public Class StartWindowTests
                             Execute("insert into CONTRACT(ContractNo, AccountName) values (7, 'Acme')")
                             LogIn()
                             Navigate(main_form.Button_contracts)
-                            Assert.Equal("8", con_home.Txtaccno.Text)
                             Dismissing(Sub()
                                            con_home.Button_new.PerformClick()
                                            Pump()
                                        End Sub)
+                            Assert.Equal("8", con_home.Txtaccno.Text)
                             Assert.Equal("8", New_contract.txtconno.Text)
                         End Sub)
     End Sub
