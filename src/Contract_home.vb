@@ -21,7 +21,9 @@ Public Class Contract_home
 
     Private Sub Button_new_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_new.Click
         getdata()
-        If New_contract.IsDisposed Then New_contract = New Contract
+        ' A new form each time, so its Load takes the number just proposed.
+        New_contract.Dispose()
+        New_contract = New Contract
         New_contract.Location = New Point(0, 0)
         New_contract.ShowInTaskbar = False
         New_contract.Show()
