@@ -39,7 +39,7 @@ Partial Class parent
         '
         'parent
         '
-        Me.ClientSize = New System.Drawing.Size(826, 545)
+        Me.ClientSize = New System.Drawing.Size(832, 550)
         Me.Controls.Add(Me.ComboBox1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.IsMdiContainer = True

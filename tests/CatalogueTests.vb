@@ -162,11 +162,15 @@ Public Class CatalogueTests
     End Sub
 
     <Fact>
-    Public Sub RecycleBinListsAndDeletes()
+    Public Sub RecycleBinListsWhatLeadDeleteMovedThereAndDeletesIt()
         OnFreshDatabase(Sub()
                             Row("RECYCLEBIN", "Acme", "Accounts", "12/01/2026")
-                            Row("RECYCLEBIN", "Ann", "Leads", "12/02/2026")
+                            Row("LEAD", 1, "Owner", "Ann", "Lee", "Acme")
                             LogIn()
+                            Navigate(main_form.Button_leads)
+                            Choose(lead_hom.ComboBox3, 0)
+                            Tick(lead_hom.DataGridView1, 1, "1")
+                            Dismissing(Sub() lead_hom.Button4.PerformClick())
                             Navigate(main_form.Button_recyclebin)
                             Dim bin = Recyclebin_form
                             Raise(bin.Label7, "OnClick", EventArgs.Empty)
