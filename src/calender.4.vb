@@ -187,9 +187,8 @@ Partial Public Class calender
         ' The clicked link is kept in link1 after the handler returns.
         link1 = DirectCast(sender, LinkLabel)
         Dim a As Integer
-        ' Month and year come from today's date, not from the month on display. The day is the one
-        ' in the link's cell.
-        Dim d As Date = Today
+        ' Month and year are those of the month on display, the day the one in the link's cell.
+        Dim d As Date = Me.d
         Label10.Text = d.Month
         Label11.Text = d.Year
         Dim b, v As Integer

@@ -163,7 +163,7 @@ Partial Class opportunity
         '
         'Cmbleads
         '
-        Me.Cmbleads.Items.AddRange(New Object() {"Advertisement", "Employee Referral", "External Referral", "Partner", "Public Relations", "Seminar", "Trade Show", "Web", "Word of mouth", "Other"})
+        Me.Cmbleads.Items.AddRange(New Object() {"Advertisement", "Employee Referral", "External Referral", "Partner", "Public Relations", "Seminar-Internal", "Seminar-Partner", "Trade Show", "Web", "Word of mouth", "Other"})
         Me.Cmbleads.Location = New System.Drawing.Point(145, 200)
         Me.Cmbleads.Name = "Cmbleads"
         Me.Cmbleads.Size = New System.Drawing.Size(250, 20)

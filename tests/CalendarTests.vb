@@ -102,4 +102,19 @@ Public Class CalendarTests
                             Assert.Equal("Next month", Assert.Single(Boxes()).Text)
                         End Sub)
     End Sub
+
+    <Fact>
+    Public Sub TheMoreLinkOfAnotherMonthListsThatMonthsNotes()
+        OnFreshDatabase(Sub()
+                            Dim nextMonth = New Date(year, month, 1).AddMonths(1)
+                            For n As Integer = 1 To 4
+                                Execute("insert into daytab(notedate,notetext,month1,perdate,year1) values (?,?,?,?,?)", nextMonth.Month & "/5/" & nextMonth.Year, "later " & n, nextMonth.Month.ToString, "5", nextMonth.Year.ToString)
+                            Next
+                            OpenCalendar()
+                            Dim cal = main_form.c
+                            Raise(cal.MonthCalendar1, "OnDateSelected", New DateRangeEventArgs(Today, Today))
+                            Raise(cal.DataGridView2.Controls.OfType(Of LinkLabel)().Single(), "OnClick", EventArgs.Empty)
+                            Assert.Equal(New Object() {"later 1"}, cal.ListBox1.Items.Cast(Of Object)().ToArray())
+                        End Sub)
+    End Sub
 End Class
