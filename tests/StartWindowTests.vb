@@ -12,6 +12,19 @@ Public Class StartWindowTests
     End Sub
 
     <Fact>
+    Public Sub AtStartTheRememberedNameIsFilledIn()
+        OnFreshDatabase(Sub()
+                            Execute("update login2 set RememberMe = 1")
+                            Using start As New mainform
+                                start.Show()
+                                Pump()
+                                Assert.Equal("admin", start.uidtxt.Text)
+                                Assert.True(start.CheckBox1.Checked)
+                            End Using
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub WrongOrEmptyPasswordStaysOnTheLoginPanel()
         OnFreshDatabase(Sub()
                             LogIn()
