@@ -64,6 +64,7 @@ Public Class SlipTests
                             Dismissing(Sub() account_form.Button9.PerformClick())
                             Assert.Equal(New Object() {1L}, Query("select AccountNo from ACCOUNT").Rows.Cast(Of DataRow)().Select(Function(r) r(0)).ToArray())
                             Assert.Equal("Beta", Query("select AccountName from ACCOUNT_HOME").Rows(0)(0))
+                            Assert.Equal("Beta", Query("select Name from RECYCLEBIN").Rows(0)(0))
                         End Sub)
     End Sub
 End Class
