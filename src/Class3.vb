@@ -311,6 +311,71 @@ Public Class Class3
         Return (Integer.Parse(ds.Tables(0).Rows(z - 1).Item(0)) + 1).ToString
     End Function
 
+    ''' <summary>
+    ''' Marks each empty box red and each filled one white. True, after a message, when one is
+    ''' empty.
+    ''' </summary>
+    Public Function missing(ByVal ParamArray boxes() As Control) As Boolean
+        For Each box As Control In boxes
+            box.BackColor = If(box.Text = "", Color.Red, Color.White)
+        Next
+        If boxes.Any(Function(box) box.Text = "") Then
+            MessageBox.Show("Fill in the fields marked red", "Message")
+            Return True
+        End If
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' Inserts the boxes' texts into the columns of table, in order, unless a row already has the
+    ''' first box's value in the first column. True when the row was saved.
+    ''' </summary>
+    Public Function saverow(ByVal table As String, ByVal columns() As String, ByVal boxes() As Control) As Boolean
+        Dim db As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory & "\welvibex.mdb;User Id=;Password=;")
+        Try
+            db.Open()
+            Dim cmd As New OleDbCommand("select count(*) from " & table & " where " & columns(0) & "=?", db)
+            cmd.Parameters.AddWithValue("@" & columns(0), boxes(0).Text)
+            If cmd.ExecuteScalar() > 0 Then
+                MessageBox.Show("This number already exists, use a different number.", "Message")
+                boxes(0).Focus()
+                Return False
+            End If
+            ' OLE DB binds the ? placeholders by position, in the order of the column list.
+            cmd = New OleDbCommand("insert into " & table & "(" & String.Join(",", columns) & ") values(" & String.Join(",", columns.Select(Function(c) "?")) & ")", db)
+            For i As Integer = 0 To columns.Length - 1
+                cmd.Parameters.AddWithValue("@" & columns(i), boxes(i).Text)
+            Next
+            cmd.ExecuteNonQuery()
+            MessageBox.Show("Data successfully saved", "Message")
+            Return True
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Return False
+        Finally
+            db.Close()
+        End Try
+    End Function
+
+    ''' <summary>Writes the boxes' texts into the row of table whose first column holds the first box's value.</summary>
+    Public Sub updaterow(ByVal table As String, ByVal columns() As String, ByVal boxes() As Control)
+        Dim db As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory & "\welvibex.mdb;User Id=;Password=;")
+        Try
+            db.Open()
+            Dim cmd As New OleDbCommand("UPDATE " & table & " SET " & String.Join(",", columns.Skip(1).Select(Function(c) c & "=?")) & " where " & columns(0) & "=?", db)
+            For i As Integer = 1 To columns.Length - 1
+                cmd.Parameters.AddWithValue("@" & columns(i), boxes(i).Text)
+            Next
+            cmd.Parameters.AddWithValue("@" & columns(0), boxes(0).Text)
+            cmd.ExecuteNonQuery()
+            MessageBox.Show("Update done", "Message")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            db.Close()
+        End Try
+    End Sub
+
     Private Sub Class3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
