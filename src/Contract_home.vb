@@ -24,21 +24,21 @@ Public Class Contract_home
         ' A new form each time, so its Load takes the number just proposed.
         New_contract.Dispose()
         New_contract = New Contract
-        New_contract.Location = New Point(0, 0)
-        New_contract.ShowInTaskbar = False
-        New_contract.Show()
-        New_contract.MdiParent = parent_form
-        New_contract.FormBorderStyle = FormBorderStyle.None
-        New_contract.BringToFront()
+        open(New_contract)
     End Sub
 
     Private Sub Button_list_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_list.Click
         If contracts Is Nothing OrElse contracts.IsDisposed Then contracts = New completeopp
-        contracts.Location = New Point(0, 0)
-        contracts.ShowInTaskbar = False
-        contracts.Show()
-        contracts.MdiParent = parent_form
-        contracts.FormBorderStyle = FormBorderStyle.None
-        contracts.BringToFront()
+        open(contracts)
+    End Sub
+
+    ''' <summary>Shows a screen inside parent_form, at 0,0 without a border, in front.</summary>
+    Private Sub open(ByVal f As Form)
+        f.Location = New Point(0, 0)
+        f.ShowInTaskbar = False
+        f.Show()
+        f.MdiParent = parent_form
+        f.FormBorderStyle = FormBorderStyle.None
+        f.BringToFront()
     End Sub
 End Class
