@@ -148,6 +148,8 @@ Partial Public Class calender
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        ' Cancel leaves no edit pending, so the next save adds a note.
+        strOp = ""
         Panel1.SendToBack()
     End Sub
 
@@ -234,9 +236,8 @@ Partial Public Class calender
         Dim prev As Date = d
         i = prev.Month
 
-        ' The view always advances one month from the previously shown month, whichever date was
-        ' picked.
-        d = prev.AddMonths(1)
+        ' The view shows the month of the date picked.
+        d = New Date(MonthCalendar1.SelectionStart.Year, m1, 1)
         getdate(d)
         getday(prev.AddDays(1))
         Dim st As String

@@ -148,8 +148,15 @@ Public Class completeopp
             End Try
         ElseIf (ComboBox5.SelectedIndex = 2) Then
 
-            str = ""
-            ds2 = obj.returndataset(str)
+            ' The contracts whose start date, stored as the date picker's text, falls in this week
+            ' from Sunday.
+            com = New OleDbCommand("select * from CONTRACT where ContractStartDate in (?,?,?,?,?,?,?)", New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory & "\welvibex.mdb;User Id=;Password=;"))
+            For day As Integer = 0 To 6
+                com.Parameters.AddWithValue("@day" & day, Today.AddDays(day - Today.DayOfWeek).ToShortDateString)
+            Next
+            ds2 = New DataSet
+            da2 = New OleDbDataAdapter(com)
+            da2.Fill(ds2)
 
             If (ds2.Tables(0).Rows.Count = 0) Then
                 MsgBox("Data does not exist  in   database")
@@ -208,9 +215,11 @@ Public Class completeopp
     Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3.Click
         Try
             Dim choose As New DataGridViewRow
-            For Each choose In DataGridView1.Rows
+            ' A copy of the rows is walked, and each ticked row leaves through its bound table, which
+            ' takes it off the grid too (Mono's Rows.Remove would leave the table behind).
+            For Each choose In DataGridView1.Rows.Cast(Of DataGridViewRow)().ToList()
                 If choose.Cells(0).Value = True Then
-                    DataGridView1.Rows.Remove(choose)
+                    CType(choose.DataBoundItem, DataRowView).Delete()
                 End If
             Next
         Catch ex As Exception

@@ -432,6 +432,7 @@ Partial Class task_home
         '
         'Timer1
         '
+        Me.Timer1.Enabled = True
         Me.Timer1.Interval = 1000
         '
         'PrintDialog1

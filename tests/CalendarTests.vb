@@ -87,19 +87,42 @@ Public Class CalendarTests
                         End Sub)
     End Sub
 
+    ''' <summary>Picks a date on the small month calendar, as a click on a day does.</summary>
+    Private Sub Pick(ByVal day As Date)
+        main_form.c.MonthCalendar1.SetDate(day)
+        Raise(main_form.c.MonthCalendar1, "OnDateSelected", New DateRangeEventArgs(day, day))
+    End Sub
+
     <Fact>
-    Public Sub PickingADateShowsTheNextMonthsDaysAndNotes()
+    Public Sub PickingADateShowsThatMonthsDaysAndNotesAndBack()
         OnFreshDatabase(Sub()
                             Dim nextMonth = New Date(year, month, 1).AddMonths(1)
                             Execute("insert into daytab(notedate,notetext,month1,perdate,year1) values (?,?,?,?,?)", nextMonth.Month & "/2/" & nextMonth.Year, "Next month", nextMonth.Month.ToString, "2", nextMonth.Year.ToString)
                             OpenCalendar()
                             Dim cal = main_form.c
                             Assert.Empty(Boxes())
-                            Raise(cal.MonthCalendar1, "OnDateSelected", New DateRangeEventArgs(Today, Today))
+                            Pick(nextMonth.AddDays(9))
                             Assert.Equal(nextMonth.Month.ToString, cal.Label10.Text)
                             Dim first = cal.DataGridView2.Rows(0).Cells(CInt(nextMonth.DayOfWeek))
                             Assert.Equal("1", Convert.ToString(first.Value))
                             Assert.Equal("Next month", Assert.Single(Boxes()).Text)
+                            Pick(Today)
+                            Assert.Equal(month.ToString, cal.Label10.Text)
+                            Assert.Equal(year.ToString, cal.Label1.Text)
+                            Assert.Empty(Boxes())
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CancelLeavesNoEditPendingSoTheNextSaveAddsANote()
+        OnFreshDatabase(Sub()
+                            OpenCalendar()
+                            AddNote(17, "Review")
+                            Raise(Boxes()(0), "OnClick", EventArgs.Empty)
+                            Dismissing(Sub() main_form.c.Button7.PerformClick())
+                            AddNote(22, "Team lunch")
+                            Dim notes = Query("select perdate, notetext from daytab order by noteno").Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString() & " " & r(1).ToString()).ToArray()
+                            Assert.Equal(New String() {"17 Review", "22 Team lunch"}, notes)
                         End Sub)
     End Sub
 
@@ -112,7 +135,7 @@ Public Class CalendarTests
                             Next
                             OpenCalendar()
                             Dim cal = main_form.c
-                            Raise(cal.MonthCalendar1, "OnDateSelected", New DateRangeEventArgs(Today, Today))
+                            Pick(nextMonth)
                             Raise(cal.DataGridView2.Controls.OfType(Of LinkLabel)().Single(), "OnClick", EventArgs.Empty)
                             Assert.Equal(New Object() {"later 1"}, cal.ListBox1.Items.Cast(Of Object)().ToArray())
                         End Sub)

@@ -140,13 +140,25 @@ Public Class CatalogueTests
                         End Sub)
     End Sub
 
+    ''' <summary>A date as the open contract form's start date picker writes it.</summary>
+    Private Function StartDateText(ByVal day As Date) As String
+        New_contract.Dateconstat.Value = day
+        Return New_contract.Dateconstat.Text
+    End Function
+
     <Fact>
-    Public Sub ContractListShowsMyContractsAndAll()
+    Public Sub ContractListShowsMyAllAndThisWeeksContractsAndDeletesTickedRows()
         OnFreshDatabase(Sub()
-                            Row("CONTRACT", 1, "veldetia ", "Acme")
-                            Row("CONTRACT", 2, "Bob", "Beta")
                             LogIn()
                             Navigate(main_form.Button_contracts)
+                            Dismissing(Sub()
+                                           con_home.Button_new.PerformClick()
+                                           Pump()
+                                       End Sub)
+                            Dim sunday = Today.AddDays(-Today.DayOfWeek)
+                            Row("CONTRACT", 1, "veldetia ", "Acme", "", "", "", "", StartDateText(sunday))
+                            Row("CONTRACT", 2, "Bob", "Beta", "", "", "", "", StartDateText(sunday.AddDays(-1)))
+                            Row("CONTRACT", 3, "Cid", "Core", "", "", "", "", StartDateText(sunday.AddDays(6)))
                             Dismissing(Sub()
                                            con_home.Button_list.PerformClick()
                                            Pump()
@@ -155,9 +167,19 @@ Public Class CatalogueTests
                             list.ComboBox5.SelectedIndex = 0
                             Dismissing(Sub() list.Button3.PerformClick())
                             Assert.Equal(New String() {"1"}, Column(list.DataGridView1, 1).ToArray())
+                            list.ComboBox5.SelectedIndex = 2
+                            Dismissing(Sub() list.Button3.PerformClick())
+                            Assert.Equal(New String() {"1", "3"}, Column(list.DataGridView1, 1).ToArray())
                             list.ComboBox5.SelectedIndex = 1
                             Dismissing(Sub() list.Button3.PerformClick())
-                            Assert.Equal(New String() {"1", "2"}, Column(list.DataGridView1, 1).ToArray())
+                            Assert.Equal(New String() {"1", "2", "3"}, Column(list.DataGridView1, 1).ToArray())
+
+                            Tick(list.DataGridView1, 1, "2")
+                            list.DataGridView1.Rows(0).Cells(0).Value = True
+                            Raise(list.Label3, "OnClick", EventArgs.Empty)
+                            Assert.Empty(Messages)
+                            Assert.Equal(New String() {"3"}, Column(list.DataGridView1, 1).ToArray())
+                            Assert.Equal(3L, Query("select count(*) from CONTRACT").Rows(0)(0))
                         End Sub)
     End Sub
 

@@ -105,9 +105,12 @@ Public Module Helpers
     ''' </summary>
     Public Sub Dismissing(ByVal action As Action)
         Dim closer As New System.Windows.Forms.Timer With {.Interval = 50}
+        ' A box is closed on the tick after the one that first sees it: a tick can come while Mono
+        ' is still showing the box, and a Close then is lost.
+        Dim seen As New HashSet(Of Form)
         AddHandler closer.Tick, Sub()
                                     For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                        If f.GetType().Name = "MessageBoxForm" Then
+                                        If f.GetType().Name = "MessageBoxForm" AndAlso Not seen.Add(f) Then
                                             Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                                             Messages.Add(CStr(field.GetValue(f)))
                                             f.Close()

@@ -119,16 +119,23 @@ Public Class WorkTests
                             form.Txtsub.Text = "Call back"
                             form.Cmbprority.Text = "High"
                             form.Cmbstatus.Text = "Not Started"
+                            form.Txtdate.Value = New Date(2027, 1, 15)
                             Dismissing(Sub() form.Button13.PerformClick())
-                            Assert.Equal("Call back", Query("select Subject from TASK where TaskNo=5").Rows(0)(0))
+                            Assert.Equal(New Object() {"Call back", "01/15/2027"}, Query("select Subject, Duedate from TASK where TaskNo=5").Rows(0).ItemArray)
+                            Dim waited = Stopwatch.StartNew()
+                            While tsk.txtfn.Text <> "6" AndAlso waited.Elapsed.TotalSeconds < 3
+                                Pump()
+                            End While
+                            Assert.Equal("6", tsk.txtfn.Text)
 
                             form.Txttno.Text = "5"
                             form.Txtassigto.Text = "Eve"
                             form.Txtsub.Text = "Call again"
                             form.Cmbprority.Text = "High"
                             form.Cmbstatus.Text = "Completed"
+                            form.Txtdate.Value = New Date(2027, 2, 1)
                             Dismissing(Sub() form.Button_change.PerformClick())
-                            Assert.Equal("Completed", Query("select Status from TASK where TaskNo=5").Rows(0)(0))
+                            Assert.Equal(New Object() {"Completed", "02/01/2027"}, Query("select Status, Duedate from TASK where TaskNo=5").Rows(0).ItemArray)
 
                             Dismissing(Sub() form.Button17.PerformClick())
                             Dim first = form.Txttno.Text
@@ -139,6 +146,8 @@ Public Class WorkTests
 
                             Choose(form.ComboBox1, 2)
                             Assert.Equal("Subject3", form.Txtsub.Text)
+                            Choose(form.ComboBox1, 4)
+                            Assert.Equal(New Date(2027, 2, 1), form.Txtdate.Value.Date)
                         End Sub)
     End Sub
 End Class
