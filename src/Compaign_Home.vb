@@ -408,7 +408,9 @@ Public Class Compaign_Home
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        ' Same precondition as Button2: ds2 must already hold a table.
+        ' Same precondition as Button2: ds2 must already hold a table. The report grid lets go of
+        ' it first, so it is left empty.
+        DataGridView2.DataSource = Nothing
         ds2.Tables(0).Columns.Clear()
 
         Me.Button2.Visible = True

@@ -1305,9 +1305,11 @@ Public Class Lead_Home
     End Sub
 
     Private Sub Button5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        ' This removes every column of the first table in ds2, which empties the grid bound to it.
+        ' The report grid lets go of the first table in ds2 before that table's columns are
+        ' removed, so the grid is left empty (Mono's grid would still paint the old columns).
         ' Before any view or report has loaded, ds2 has no tables and this line throws. No handler
         ' catches it.
+        DataGridView2.DataSource = Nothing
         ds2.Tables(0).Columns.Clear()
     End Sub
 

@@ -835,10 +835,11 @@ Public Class account
         Button10.BackgroundImage = mainModule.lead_hom.ImageList1.Images(2)
     End Sub
     ''' <summary>
-    ''' Removing the columns of ds2's first table empties the report grid bound to it. The next
-    ''' report choice fills ds2 again.
+    ''' The report grid lets go of ds2's first table, which then loses its columns, so the grid is
+    ''' left empty. The next report choice fills ds2 again.
     ''' </summary>
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+        DataGridView2.DataSource = Nothing
         ds2.Tables(0).Columns.Clear()
     End Sub
     Private Sub Button11_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button11.MouseEnter

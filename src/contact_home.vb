@@ -1276,8 +1276,9 @@ Public Class contact_home
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        ' Removes every column from the report table, leaving the bound grid empty. Choosing the
-        ' report again fetches fresh data.
+        ' The report grid lets go of the report table, which then loses every column, so the grid
+        ' is left empty. Choosing the report again fetches fresh data.
+        DataGridView2.DataSource = Nothing
         ds2.Tables(0).Columns.Clear()
         Button7.Visible = True
         Button8.Visible = True

@@ -842,8 +842,10 @@ Public Class opportunityhome
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        ' Removes the columns from ds2's first table, which the last view or report bound to.
+        ' The report grid lets go of ds2's first table, which the last view or report bound to, and
+        ' the table loses its columns, so the grid is left empty.
         ' Before anything is loaded ds2 has no table, so this throws, and it is not inside a Try.
+        DataGridView2.DataSource = Nothing
         ds2.Tables(0).Columns.Clear()
         Button8.Visible = True
         Button9.Visible = True
