@@ -96,6 +96,7 @@ Partial Class Search_quarodor
         Me.Controls.Add(Me.Button_go)
         Me.Controls.Add(Me.DataGridView1)
         Me.Name = "Search_quarodor"
+        Me.ShowInTaskbar = False
         Me.Text = "Search"
 
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()

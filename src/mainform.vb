@@ -74,8 +74,6 @@ Public Class mainform
             f.BringToFront()
         Else
             f.Location = New Point(0, 0)
-            f.Height = 520
-            f.Width = 826
             f.ShowInTaskbar = False
             f.Show()
             f.StartPosition = FormStartPosition.Manual
@@ -83,6 +81,11 @@ Public Class mainform
             f.TopMost = True
             f.MdiParent = parent_form
             f.FormBorderStyle = FormBorderStyle.None
+            ' Sized once the border is gone (Mono keeps the old outer size then). A screen laid out
+            ' taller (the dashboard) keeps its height, and parent_form grows to show it whole.
+            f.Height = Math.Max(520, f.Controls.Cast(Of Control)().Max(Function(c) c.Bottom))
+            f.Width = 826
+            parent_form.Height = f.Height + 30
         End If
     End Sub
 

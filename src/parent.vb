@@ -3,9 +3,53 @@
 ''' code puts it; Mono would otherwise cascade a form that becomes a child after it is shown.
 ''' </summary>
 Public Class parent
+    Dim restacking As New HashSet(Of Control)
+
     Private Sub parent_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         For Each area As MdiClient In Controls.OfType(Of MdiClient)()
-            AddHandler area.ControlAdded, Sub(s, added) BeginInvoke(New MethodInvoker(Sub() added.Control.Location = New Point(0, 0)))
+            AddHandler area.ControlAdded, Sub(s, added)
+                                              BeginInvoke(New MethodInvoker(Sub()
+                                                                                added.Control.Location = New Point(0, 0)
+                                                                                refocus(added.Control)
+                                                                            End Sub))
+                                              keeporder(added.Control)
+                                          End Sub
         Next
+    End Sub
+
+    ''' <summary>
+    ''' A screen that becomes a child after it is shown gets new windows, but Mono keeps the focus on
+    ''' the old window of its focused control, so no key reaches it. That control is told it lost
+    ''' the focus and is focused again.
+    ''' </summary>
+    Private Sub refocus(ByVal screen As Form)
+        Dim box As Control = screen.ActiveControl
+        If box Is Nothing OrElse Not box.Focused Then Exit Sub
+        box.WindowTarget.OnMessage(Message.Create(box.Handle, &H8, IntPtr.Zero, IntPtr.Zero))
+        box.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Watches every control of a screen: Mono stacks one that is shown after load beneath its
+    ''' siblings, where Windows Forms keeps the designer's order.
+    ''' </summary>
+    Private Sub keeporder(ByVal screen As Control)
+        For Each child As Control In screen.Controls
+            RemoveHandler child.VisibleChanged, AddressOf restack
+            AddHandler child.VisibleChanged, AddressOf restack
+            keeporder(child)
+        Next
+    End Sub
+
+    ''' <summary>Stacks the siblings of a control just shown in their Controls order again, the first on top.</summary>
+    Private Sub restack(ByVal sender As Object, ByVal e As EventArgs)
+        Dim box As Control = sender.Parent
+        If Not sender.Visible OrElse box Is Nothing OrElse Not restacking.Add(box) Then Exit Sub
+        BeginInvoke(New MethodInvoker(Sub()
+                                          restacking.Remove(box)
+                                          For Each sibling As Control In box.Controls.Cast(Of Control)().Reverse().ToList()
+                                              sibling.BringToFront()
+                                          Next
+                                      End Sub))
     End Sub
 End Class

@@ -1,0 +1,110 @@
+''' <summary>Screens fit the parent window and stack their controls as their designers lay them out.</summary>
+Public Class LayoutTests
+    ''' <summary>Where a control lies in the parent window's client area.</summary>
+    Private Function InParent(ByVal ctl As Control) As Rectangle
+        Return parent_form.RectangleToClient(ctl.RectangleToScreen(New Rectangle(Point.Empty, ctl.Size)))
+    End Function
+
+    <Fact>
+    Public Sub LeadsExportButtonsAndCampaignPickerLieInsideTheParentWindow()
+        OnFreshDatabase(Sub()
+                            LogIn()
+                            Navigate(main_form.Button_leads)
+                            For Each ctl As Control In {lead_hom.Button1, lead_hom.Button9, lead_hom.Button10, lead_hom.Button12, lead_hom.Button13, lead_hom.ComboBox1}
+                                Assert.True(parent_form.ClientRectangle.Contains(InParent(ctl)), ctl.Name & " at " & InParent(ctl).ToString())
+                            Next
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheDashboardFromTheBarShowsItsButtonRowWhole()
+        OnFreshDatabase(Sub()
+                            LogIn()
+                            Navigate(main_form.Button_dashboard)
+                            Dim area = parent_form.Controls.OfType(Of MdiClient)().Single()
+                            For Each button As Control In {New_dash.Button_change, New_dash.Button10}
+                                Assert.True(area.ClientRectangle.Contains(area.RectangleToClient(button.RectangleToScreen(button.ClientRectangle))), button.Text)
+                            Next
+                            Navigate(main_form.Button_leads)
+                            Assert.Equal(550, parent_form.Height)
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheOpportunitiesViewGridLiesAboveTheGroupBoxes()
+        OnFreshDatabase(Sub()
+                            Row("OPPORTUNITY", 1, "Owner", "Deal")
+                            LogIn()
+                            Navigate(main_form.Button_opportunities)
+                            Choose(opport.ComboBox5, 0)
+                            Dim grid = opport.DataGridView1
+                            Dim box = opport.GroupBox4
+                            opport.Refresh()
+                            Pump()
+                            ' A point of a group box that the grid's empty area also covers: the
+                            ' screen shows the grid's background there when the grid is on top.
+                            Dim spot = box.PointToScreen(New Point(box.Width - 20, box.Height - 20))
+                            Assert.Equal(DataGridViewHitTestType.None, grid.HitTest(grid.PointToClient(spot).X, grid.PointToClient(spot).Y).Type)
+                            Using shot As New Bitmap(1, 1)
+                                Using g = Graphics.FromImage(shot)
+                                    g.CopyFromScreen(spot, Point.Empty, New Size(1, 1))
+                                End Using
+                                Assert.Equal(grid.BackgroundColor.ToArgb(), shot.GetPixel(0, 0).ToArgb())
+                            End Using
+                        End Sub)
+    End Sub
+End Class
+''' <summary>Keys typed through the X server, as a user types them.</summary>
+Public Class TypingTests
+    <DllImport("libX11.so.6")> Private Shared Function XOpenDisplay(ByVal name As IntPtr) As IntPtr
+    End Function
+    <DllImport("libX11.so.6")> Private Shared Function XStringToKeysym(ByVal name As String) As IntPtr
+    End Function
+    <DllImport("libX11.so.6")> Private Shared Function XKeysymToKeycode(ByVal display As IntPtr, ByVal keysym As IntPtr) As Byte
+    End Function
+    <DllImport("libX11.so.6")> Private Shared Function XFlush(ByVal display As IntPtr) As Integer
+    End Function
+    <DllImport("libXtst.so.6")> Private Shared Function XTestFakeMotionEvent(ByVal display As IntPtr, ByVal screen As Integer, ByVal x As Integer, ByVal y As Integer, ByVal delay As UIntPtr) As Integer
+    End Function
+    <DllImport("libXtst.so.6")> Private Shared Function XTestFakeButtonEvent(ByVal display As IntPtr, ByVal button As UInteger, ByVal press As Boolean, ByVal delay As UIntPtr) As Integer
+    End Function
+    <DllImport("libXtst.so.6")> Private Shared Function XTestFakeKeyEvent(ByVal display As IntPtr, ByVal keycode As UInteger, ByVal press As Boolean, ByVal delay As UIntPtr) As Integer
+    End Function
+
+    ''' <summary>Clicks a control and types lower-case letters into it through the X server, as a user's mouse and keys do.</summary>
+    Private Sub ClickAndType(ByVal box As Control, ByVal letters As String)
+        Dim display = XOpenDisplay(IntPtr.Zero)
+        Dim spot = box.PointToScreen(New Point(box.Width \ 2, box.Height \ 2))
+        XTestFakeMotionEvent(display, -1, spot.X, spot.Y, UIntPtr.Zero)
+        XTestFakeButtonEvent(display, 1, True, UIntPtr.Zero)
+        XTestFakeButtonEvent(display, 1, False, UIntPtr.Zero)
+        For Each letter In letters
+            Dim code = XKeysymToKeycode(display, XStringToKeysym(letter.ToString()))
+            XTestFakeKeyEvent(display, code, True, UIntPtr.Zero)
+            XTestFakeKeyEvent(display, code, False, UIntPtr.Zero)
+        Next
+        XFlush(display)
+        Dim waited = Stopwatch.StartNew()
+        While waited.ElapsedMilliseconds < 1000
+            Pump()
+        End While
+    End Sub
+
+    <Fact>
+    Public Sub ASearchTypedFromCampaignsFindsItsRows()
+        OnFreshDatabase(Sub()
+                            Row("CAMPAIGN", 1, "Owner", "Spring")
+                            Row("CAMPAIGN", 2, "Owner", "Autumn")
+                            LogIn()
+                            Navigate(main_form.Button_campaigns)
+                            Dismissing(Sub() new_Compaign_Home.Button8.PerformClick())
+                            Dim search = new_search
+                            Pump()
+                            ClickAndType(search.TextBox1, "spri")
+                            search.ComboBox1.SelectedIndex = 1
+                            Dismissing(Sub() search.Button_go.PerformClick())
+                            Dim found = CType(search.DataGridView1.DataSource, DataTable)
+                            Assert.Equal(New String() {"Spring"}, found.Rows.Cast(Of DataRow)().Select(Function(r) r("CampaignName").ToString()).ToArray())
+                        End Sub)
+    End Sub
+End Class
