@@ -7,13 +7,11 @@ Public Class parent
 
     Private Sub parent_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         For Each area As MdiClient In Controls.OfType(Of MdiClient)()
-            AddHandler area.ControlAdded, Sub(s, added)
-                                              BeginInvoke(New MethodInvoker(Sub()
-                                                                                added.Control.Location = New Point(0, 0)
-                                                                                refocus(added.Control)
-                                                                            End Sub))
-                                              keeporder(added.Control)
-                                          End Sub
+            AddHandler area.ControlAdded, Sub(s, added) BeginInvoke(New MethodInvoker(Sub()
+                                                                                          added.Control.Location = New Point(0, 0)
+                                                                                          keeporder(added.Control)
+                                                                                          refocus(added.Control)
+                                                                                      End Sub))
         Next
     End Sub
 
@@ -30,26 +28,33 @@ Public Class parent
     End Sub
 
     ''' <summary>
-    ''' Watches every control of a screen: Mono stacks one that is shown after load beneath its
-    ''' siblings, where Windows Forms keeps the designer's order.
+    ''' Stacks every control of a screen in its designer order, and watches them: Mono stacks a
+    ''' control that is shown after the screen beneath its siblings, where Windows Forms keeps the
+    ''' designer's order.
     ''' </summary>
-    Private Sub keeporder(ByVal screen As Control)
-        For Each child As Control In screen.Controls
+    Private Sub keeporder(ByVal box As Control)
+        For Each child As Control In box.Controls
             RemoveHandler child.VisibleChanged, AddressOf restack
             AddHandler child.VisibleChanged, AddressOf restack
             keeporder(child)
         Next
+        stack(box)
     End Sub
 
-    ''' <summary>Stacks the siblings of a control just shown in their Controls order again, the first on top.</summary>
+    ''' <summary>Stacks a control's children in their Controls order again, the first on top.</summary>
+    Private Sub stack(ByVal box As Control)
+        For Each child As Control In box.Controls.Cast(Of Control)().Reverse().ToList()
+            child.BringToFront()
+        Next
+    End Sub
+
+    ''' <summary>Restacks the siblings of a control that was just shown, once the screen is idle.</summary>
     Private Sub restack(ByVal sender As Object, ByVal e As EventArgs)
         Dim box As Control = sender.Parent
         If Not sender.Visible OrElse box Is Nothing OrElse Not restacking.Add(box) Then Exit Sub
         BeginInvoke(New MethodInvoker(Sub()
                                           restacking.Remove(box)
-                                          For Each sibling As Control In box.Controls.Cast(Of Control)().Reverse().ToList()
-                                              sibling.BringToFront()
-                                          Next
+                                          stack(box)
                                       End Sub))
     End Sub
 End Class

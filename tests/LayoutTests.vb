@@ -30,27 +30,35 @@ Public Class LayoutTests
                         End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Whether the screen shows a grid above a group box: at a point of the box that the grid's
+    ''' empty area also covers, it shows the grid's background then.
+    ''' </summary>
+    Private Sub AssertGridOnTop(ByVal grid As DataGridView, ByVal box As Control)
+        grid.FindForm().Refresh()
+        Pump()
+        Dim spot = box.PointToScreen(New Point(box.Width - 20, box.Height - 20))
+        Assert.Equal(DataGridViewHitTestType.None, grid.HitTest(grid.PointToClient(spot).X, grid.PointToClient(spot).Y).Type)
+        Using shot As New Bitmap(1, 1)
+            Using g = Graphics.FromImage(shot)
+                g.CopyFromScreen(spot, Point.Empty, New Size(1, 1))
+            End Using
+            Assert.Equal(grid.BackgroundColor.ToArgb(), shot.GetPixel(0, 0).ToArgb())
+        End Using
+    End Sub
+
     <Fact>
-    Public Sub TheOpportunitiesViewGridLiesAboveTheGroupBoxes()
+    Public Sub GridsShownLaterLieAboveTheGroupBoxes()
         OnFreshDatabase(Sub()
                             Row("OPPORTUNITY", 1, "Owner", "Deal")
+                            Row("CONTACT", 1, "Ann", "Lee")
                             LogIn()
                             Navigate(main_form.Button_opportunities)
                             Choose(opport.ComboBox5, 0)
-                            Dim grid = opport.DataGridView1
-                            Dim box = opport.GroupBox4
-                            opport.Refresh()
-                            Pump()
-                            ' A point of a group box that the grid's empty area also covers: the
-                            ' screen shows the grid's background there when the grid is on top.
-                            Dim spot = box.PointToScreen(New Point(box.Width - 20, box.Height - 20))
-                            Assert.Equal(DataGridViewHitTestType.None, grid.HitTest(grid.PointToClient(spot).X, grid.PointToClient(spot).Y).Type)
-                            Using shot As New Bitmap(1, 1)
-                                Using g = Graphics.FromImage(shot)
-                                    g.CopyFromScreen(spot, Point.Empty, New Size(1, 1))
-                                End Using
-                                Assert.Equal(grid.BackgroundColor.ToArgb(), shot.GetPixel(0, 0).ToArgb())
-                            End Using
+                            AssertGridOnTop(opport.DataGridView1, opport.GroupBox4)
+                            Navigate(main_form.Button_contacts)
+                            Choose(contact_form.Combobox3, 0)
+                            AssertGridOnTop(contact_form.DataGridView2, contact_form.GroupBox1)
                         End Sub)
     End Sub
 End Class
