@@ -23,7 +23,7 @@ Public Class parent
     Private Sub refocus(ByVal screen As Form)
         Dim box As Control = screen.ActiveControl
         If box Is Nothing OrElse Not box.Focused Then Exit Sub
-        box.WindowTarget.OnMessage(Message.Create(box.Handle, &H8, IntPtr.Zero, IntPtr.Zero))
+        box.WindowTarget.OnMessage(Message.Create(box.Handle, &H8, IntPtr.Zero, IntPtr.Zero)) ' WM_KILLFOCUS
         box.Focus()
     End Sub
 
