@@ -1,9 +1,11 @@
 ''' <summary>Screens fit the parent window and stack their controls as their designers lay them out.</summary>
 Public Class LayoutTests
-    ''' <summary>Where a control lies in the parent window's client area.</summary>
-    Private Function InParent(ByVal ctl As Control) As Rectangle
-        Return parent_form.RectangleToClient(ctl.RectangleToScreen(New Rectangle(Point.Empty, ctl.Size)))
-    End Function
+    ''' <summary>Asserts that a control lies whole inside the parent window's area for screens.</summary>
+    Private Sub AssertInsideScreenArea(ByVal ctl As Control)
+        Dim area = parent_form.Controls.OfType(Of MdiClient)().Single()
+        Dim place = area.RectangleToClient(ctl.RectangleToScreen(ctl.ClientRectangle))
+        Assert.True(area.ClientRectangle.Contains(place), ctl.Name & " at " & place.ToString())
+    End Sub
 
     <Fact>
     Public Sub LeadsExportButtonsAndCampaignPickerLieInsideTheParentWindow()
@@ -11,7 +13,7 @@ Public Class LayoutTests
                             LogIn()
                             Navigate(main_form.Button_leads)
                             For Each ctl As Control In {lead_hom.Button1, lead_hom.Button9, lead_hom.Button10, lead_hom.Button12, lead_hom.Button13, lead_hom.ComboBox1}
-                                Assert.True(parent_form.ClientRectangle.Contains(InParent(ctl)), ctl.Name & " at " & InParent(ctl).ToString())
+                                AssertInsideScreenArea(ctl)
                             Next
                         End Sub)
     End Sub
@@ -21,10 +23,8 @@ Public Class LayoutTests
         OnFreshDatabase(Sub()
                             LogIn()
                             Navigate(main_form.Button_dashboard)
-                            Dim area = parent_form.Controls.OfType(Of MdiClient)().Single()
-                            For Each button As Control In {New_dash.Button_change, New_dash.Button10}
-                                Assert.True(area.ClientRectangle.Contains(area.RectangleToClient(button.RectangleToScreen(button.ClientRectangle))), button.Text)
-                            Next
+                            AssertInsideScreenArea(New_dash.Button_change)
+                            AssertInsideScreenArea(New_dash.Button10)
                             Navigate(main_form.Button_leads)
                             Assert.Equal(550, parent_form.Height)
                         End Sub)
