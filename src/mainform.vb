@@ -79,13 +79,13 @@ Public Class mainform
             f.StartPosition = FormStartPosition.Manual
             f.Padding = New Padding(0, 0, 0, 0)
             f.TopMost = True
-            f.MdiParent = parent_form
-            f.FormBorderStyle = FormBorderStyle.None
-            ' Sized once the border is gone (Mono keeps the old outer size then). A screen laid out
-            ' taller (the dashboard) keeps its height, and parent_form grows to show it whole.
+            ' Sized before it becomes a child, as the other openers do; parent keeps that size. A
+            ' screen laid out taller (the dashboard) keeps its height, and parent_form grows to show it whole.
             f.Height = Math.Max(520, f.Controls.Cast(Of Control)().Max(Function(c) c.Bottom))
             f.Width = 826
             parent_form.Height = f.Height + 30
+            f.MdiParent = parent_form
+            f.FormBorderStyle = FormBorderStyle.None
         End If
     End Sub
 

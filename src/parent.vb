@@ -7,12 +7,31 @@ Public Class parent
 
     Private Sub parent_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         For Each area As MdiClient In Controls.OfType(Of MdiClient)()
-            AddHandler area.ControlAdded, Sub(s, added) BeginInvoke(New MethodInvoker(Sub()
-                                                                                          added.Control.Location = New Point(0, 0)
-                                                                                          keeporder(added.Control)
-                                                                                          refocus(added.Control)
-                                                                                      End Sub))
+            AddHandler area.ControlAdded, Sub(s, added)
+                                              ' Mono grows a screen each time its border is set, here and when it is shown
+                                              ' again: it is given back the size its opener gave it, or its client area if it
+                                              ' had no window yet, as Windows Forms keeps them.
+                                              Dim screen As Control = added.Control
+                                              Dim given As Size = If(screen.IsHandleCreated, screen.Size, screen.ClientSize)
+                                              AddHandler screen.VisibleChanged, Sub() If screen.Visible Then BeginInvoke(New MethodInvoker(Sub() screen.Size = given))
+                                              AddHandler screen.EnabledChanged, AddressOf regain
+                                              BeginInvoke(New MethodInvoker(Sub()
+                                                                                screen.Location = New Point(0, 0)
+                                                                                screen.Size = given
+                                                                                keeporder(screen)
+                                                                                refocus(screen)
+                                                                            End Sub))
+                                          End Sub
         Next
+    End Sub
+
+    ''' <summary>
+    ''' A message box disables every screen while it is open. Mono gives the keyboard focus back to
+    ''' no window when it closes, and a click then moves it nowhere; Windows gives it back to the
+    ''' focused control of the screen in front, and so does this.
+    ''' </summary>
+    Private Sub regain(ByVal sender As Object, ByVal e As EventArgs)
+        If sender.Enabled AndAlso sender Is ActiveMdiChild AndAlso sender.ActiveControl IsNot Nothing Then BeginInvoke(New MethodInvoker(Sub() sender.ActiveControl.Focus()))
     End Sub
 
     ''' <summary>

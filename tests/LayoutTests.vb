@@ -30,6 +30,35 @@ Public Class LayoutTests
                         End Sub)
     End Sub
 
+    <Fact>
+    Public Sub HelpOpenedAgainKeepsTheParentWindowsHeight()
+        OnFreshDatabase(Sub()
+                            LogIn()
+                            Navigate(main_form.Button_help)
+                            Navigate(main_form.Button_leads)
+                            Navigate(main_form.Button_help)
+                            Assert.Equal(550, parent_form.Height)
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AScreenOpenedAfterACreateNewFormAndASearchHasNoScrollBars()
+        OnFreshDatabase(Sub()
+                            LogIn()
+                            Navigate(main_form.Button_campaigns)
+                            Choose(new_Compaign_Home.ComboBox_new, 1)
+                            Navigate(main_form.Button_campaigns)
+                            Dismissing(Sub() new_Compaign_Home.Button8.PerformClick())
+                            Navigate(main_form.Button_contracts)
+                            Pump()
+                            Dim area = parent_form.Controls.OfType(Of MdiClient)().Single()
+                            For Each bar In {"hbar", "vbar"}
+                                Dim scroll As ScrollBar = area.GetType().GetField(bar, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(area)
+                                Assert.False(scroll.Visible, bar)
+                            Next
+                        End Sub)
+    End Sub
+
     ''' <summary>
     ''' Whether the screen shows a grid above a group box: at a point of the box that the grid's
     ''' empty area also covers, it shows the grid's background then.
@@ -96,6 +125,21 @@ Public Class TypingTests
         While waited.ElapsedMilliseconds < 1000
             Pump()
         End While
+    End Sub
+
+    <Fact>
+    Public Sub AfterTheEmptyNoteWarningTheCalendarsNoteBoxTakesKeys()
+        OnFreshDatabase(Sub()
+                            LogIn()
+                            Navigate(main_form.Button_calendar)
+                            Dim cal = main_form.c
+                            ClickAndType(cal.DataGridView2, "")
+                            Dismissing(Sub() cal.Button6.PerformClick())
+                            Assert.Equal({"Enter the notes"}, Messages)
+                            ClickAndType(cal.RichTextBox1, "call")
+                            Dismissing(Sub() cal.Button6.PerformClick())
+                            Assert.Equal("call", Query("select notetext from daytab").Rows(0)(0))
+                        End Sub)
     End Sub
 
     <Fact>
