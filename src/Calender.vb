@@ -26,7 +26,7 @@ Partial Public Class calender
         Static l, m As Integer
         Dim ct As Integer
 
-        AddHandler tmpsrtxt2.Click, AddressOf textboxmonth_click
+        AddHandler T.Click, AddressOf textboxmonth_click
 
         ' Names are not checked for uniqueness, so repeating i1 gives two controls with the same
         ' Name.
@@ -118,69 +118,67 @@ Partial Public Class calender
             m = 155
 
         ElseIf Label15.Text = "3" And Label4.Text = "0" Then
-            ' From row 3 the column step drops from 115 to 100 px, and in row 5 to 15 px, so the
-            ' same column has different offsets in different rows.
             l = 6
             m = 255
         ElseIf Label15.Text = "3" And Label4.Text = "1" Then
-            l = 110
+            l = 115
             m = 255
         ElseIf Label15.Text = "3" And Label4.Text = "2" Then
-            l = 210
+            l = 230
             m = 255
         ElseIf Label15.Text = "3" And Label4.Text = "3" Then
-            l = 310
+            l = 345
             m = 255
         ElseIf Label15.Text = "3" And Label4.Text = "4" Then
-            l = 410
+            l = 460
             m = 255
         ElseIf Label15.Text = "3" And Label4.Text = "5" Then
-            l = 510
+            l = 575
             m = 255
         ElseIf Label15.Text = "3" And Label4.Text = "6" Then
-            l = 610
+            l = 690
             m = 255
         ElseIf Label15.Text = "4" And Label4.Text = "0" Then
             l = 6
             m = 330
         ElseIf Label15.Text = "4" And Label4.Text = "1" Then
-            l = 110
+            l = 115
             m = 330
         ElseIf Label15.Text = "4" And Label4.Text = "2" Then
-            l = 210
+            l = 230
             m = 330
         ElseIf Label15.Text = "4" And Label4.Text = "3" Then
-            l = 310
+            l = 345
             m = 330
         ElseIf Label15.Text = "4" And Label4.Text = "4" Then
-            l = 410
+            l = 460
             m = 330
         ElseIf Label15.Text = "4" And Label4.Text = "5" Then
-            l = 510
+            l = 575
             m = 330
         ElseIf Label15.Text = "4" And Label4.Text = "6" Then
-            l = 610
+            l = 690
             m = 330
         ElseIf Label15.Text = "5" And Label4.Text = "0" Then
             l = 6
             m = 380
         ElseIf Label15.Text = "5" And Label4.Text = "1" Then
-            l = 15
+            l = 115
             m = 380
         ElseIf Label15.Text = "5" And Label4.Text = "2" Then
-            l = 30
+            l = 230
             m = 380
         ElseIf Label15.Text = "5" And Label4.Text = "3" Then
-            l = 45
+            l = 345
             m = 380
         ElseIf Label15.Text = "5" And Label4.Text = "4" Then
-            l = 60
+            l = 460
             m = 380
         ElseIf Label15.Text = "5" And Label4.Text = "5" Then
-            l = 75
+            l = 575
             m = 380
         ElseIf Label15.Text = "5" And Label4.Text = "6" Then
-            l = 90
+            l = 690
             m = 380
         End If
         ' The point is relative to DataGridView2, because the cell is added to its Controls.
