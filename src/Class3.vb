@@ -48,7 +48,7 @@ Public Class Class3
             dbuser = ""
             dbuser = CType((cmd1.ExecuteScalar), String)
             ' If login2 is empty, dbuser is Nothing and TrimEnd throws. The Catch shows the
-            ' message and the function returns False.
+            ' message and the function returns True.
             dbuser = dbuser.TrimEnd()
             ' True means the name does not match the stored one.
             If dbuser <> user_name Then
@@ -58,6 +58,7 @@ Public Class Class3
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+            checkuser = True
         Finally
             ' This closes the SQL Server connection con, not the Access connection db.
             con.Close()
@@ -77,7 +78,7 @@ Public Class Class3
             dbuser = CType((cmd1.ExecuteScalar), String)
             dbuser = dbuser.TrimEnd()
             ' True means the password does not match. An empty table behaves as in checkuser and
-            ' returns False.
+            ' returns True.
             If dbuser <> user_pass Then
                 checkpwd = True
             Else
@@ -85,6 +86,7 @@ Public Class Class3
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+            checkpwd = True
         Finally
             con.Close()
         End Try
@@ -113,6 +115,7 @@ Public Class Class3
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+            checkeid = True
         Finally
             con.Close()
         End Try
@@ -139,7 +142,8 @@ Public Class Class3
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)
-            ' The connection is closed only when the statement throws.
+        Finally
+            ' The connection is closed whether or not the statement throws.
             db.Close()
         End Try
 
@@ -164,6 +168,7 @@ Public Class Class3
         ' returned earlier shows the newest results, with only the newest query's columns.
         ds1.Reset()
         da.Fill(ds1, "data")
+        db.Close()
 
         Return ds1
     End Function
@@ -195,16 +200,17 @@ Public Class Class3
             End If
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
+        Finally
             db.Close()
         End Try
     End Function
 
     Public Function delete(ByVal sql As String, ByVal k As Int32) As Int32
+        Dim db As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory & "\welvibex.mdb;User Id=;Password=;")
         Try
             ' Returns 1 when exactly one row was deleted. Any other count, or an exception,
             ' returns 0.
             Dim no As Integer = Nothing
-            Dim db As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory & "\welvibex.mdb;User Id=;Password=;")
             If db.State = ConnectionState.Closed Then
                 db.Open()
             End If
@@ -222,8 +228,7 @@ Public Class Class3
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            ' Here db is the class-level connection, because the db declared inside Try is out of
-            ' scope in Finally.
+            ' Here db is the connection opened by this call.
             db.Close()
             com.Dispose()
         End Try
@@ -253,6 +258,7 @@ Public Class Class3
             End If
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
+        Finally
             db.Close()
         End Try
     End Function
@@ -271,9 +277,9 @@ Public Class Class3
     End Function
 
     Public Function deleteall(ByVal sql As String) As Int32
+        Dim db As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory & "\welvibex.mdb;User Id=;Password=;")
         Try
             Dim no As Integer = Nothing
-            Dim db As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory & "\welvibex.mdb;User Id=;Password=;")
             If db.State = ConnectionState.Closed Then
                 db.Open()
             End If
