@@ -111,6 +111,7 @@ Public Class Compaign_Home
                 Me.DataGridView2.AutoResizeRows()
                 Me.DataGridView2.ForeColor = Color.Black
                 Me.DataGridView2.RowHeadersVisible = False
+                db.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
                 db.Close()
@@ -362,15 +363,15 @@ Public Class Compaign_Home
         Me.Panel1.Visible = True
     End Sub
     ''' <summary>
-    ''' Any content click ticks the current row's Select box; this handler only ever sets it, never
-    ''' clears it.
+    ''' Any content click toggles the current row's Select box, ticking it when clear and clearing
+    ''' it when ticked.
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
         Dim irow As System.Windows.Forms.DataGridViewRow = New System.Windows.Forms.DataGridViewRow
         Dim crr As Integer = 0
         irow = DataGridView1.CurrentRow
         crr = irow.Index
-        irow.Cells(0).Value = True
+        irow.Cells(0).Value = Not (irow.Cells(0).Value = True)
     End Sub
     Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
@@ -446,7 +447,7 @@ Public Class Compaign_Home
     Public Sub getdata()
         db = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Directory.GetCurrentDirectory() & "\welvibex.mdb;User Id=;" & "Password=;")
         Dim ds As New DataSet
-        da1 = New OleDbDataAdapter("select * from CAMPAIGN", db)
+        da1 = New OleDbDataAdapter("select * from CAMPAIGN order by CampaignNo", db)
         da1.Fill(ds, "CAMPAIGN")
         Dim count As Integer
         count = ds.Tables(0).Rows.Count
@@ -455,9 +456,8 @@ Public Class Compaign_Home
             Me.Txtaccno.Text = 1
         Else
             ' The next number is the first column of the last row the adapter returns, plus one.
-            ' The query sets no order, so this follows the order rows come back in, not the
-            ' largest number. If the last row holds 41, the box shows 42. Integer.Parse throws if
-            ' that column holds anything but digits.
+            ' The query orders by CampaignNo, so this is the largest number. If the last row holds
+            ' 41, the box shows 42. Integer.Parse throws if that column holds anything but digits.
             Me.Txtaccno.Text = (Integer.Parse(ds.Tables(0).Rows(count - 1).Item(0)) + 1).ToString()
         End If
 
@@ -555,13 +555,9 @@ Public Class Compaign_Home
         Me.Txttype.BackColor = Color.White
         Me.Txtphone.BackColor = Color.White
         ' Moves Txtaccno on to the number after the one just saved.
+        db.Close()
         getdata()
         db.Close()
-
-
-        If db.State = ConnectionState.Closed Then
-            db.Open()
-        End If
 
     End Sub
 
@@ -1127,12 +1123,14 @@ Public Class Compaign_Home
                                 mainModule.newcomp.Txtactcost.Text = objdr(13).ToString()
                             End While
                         End If
+                        objdr.Close()
 
                     End If
                 Next
             Else
                 MessageBox.Show("Select only one row for editing", "Message :Campaign")
             End If
+            db.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -1184,9 +1182,6 @@ Public Class Compaign_Home
                 End If
             Next
             db.Close()
-            If db.State = ConnectionState.Closed Then
-                db.Open()
-            End If
             ' The grid is rebound to the full list so the moved rows disappear. The View combo's
             ' "Last 3" trimming is not reapplied.
             str = "select * from CAMPAIGN  "
