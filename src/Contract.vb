@@ -56,12 +56,12 @@ Public Class Contract
             Dim adp As New OleDb.OleDbDataAdapter
             Dim ds As New DataSet
             adp = New OleDb.OleDbDataAdapter("select ContractNo from CONTRACT order by ContractNo ", db)
-            adp.Fill(ds2, "CONTRACT")
+            adp.Fill(ds, "CONTRACT")
             Dim r As Integer
             Dim c As Integer
-            r = ds2.Tables(0).Rows.Count
+            r = ds.Tables(0).Rows.Count
             For c = 0 To r - 1
-                ComboBox1.Items.Add(ds2.Tables(0).Rows(c).Item(0).ToString)
+                ComboBox1.Items.Add(ds.Tables(0).Rows(c).Item(0).ToString)
             Next
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -117,17 +117,17 @@ Public Class Contract
         If db.State = ConnectionState.Closed Then
             db.Open()
         End If
-        str = "select *  from CONTRACT"
+        str = "select *  from CONTRACT order by ContractNo"
         ds2 = obj.returndataset(str)
         Dim count As Integer
         count = ds2.Tables(0).Rows.Count
+        db.Close()
         ' An empty table starts numbering at 1.
         If count = 0 Then
             txtconno.Text = 1
         Else
-            ' The next number is column 0 of the last row as returned, plus 1; a last value of 41
-            ' gives 42. The query has no ORDER BY, so the row taken depends on the order the
-            ' database returns. Column 0 must parse as an integer, otherwise Int32.Parse throws
+            ' The next number is column 0 of the last row in ContractNo order, plus 1; a last
+            ' value of 41 gives 42. Column 0 must parse as an integer, otherwise Int32.Parse throws
             ' and nothing here catches it.
             txtconno.Text = (Int32.Parse(ds2.Tables(0).Rows(count - 1).Item(0)) + 1).ToString
         End If
@@ -160,6 +160,7 @@ Public Class Contract
             MsgBox(ex.Message)
 
         End Try
+        db.Close()
 
     End Sub
 
@@ -237,6 +238,7 @@ Public Class Contract
             ct = ds.Tables(0).Rows.Count
             ct = ct + 1
             com = New OleDb.OleDbCommand
+            db.Close()
             db = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory & "\welvibex.mdb;User Id=;Password=;")
 
             If db.State = ConnectionState.Closed Then
@@ -359,10 +361,11 @@ Public Class Contract
         If db.State = ConnectionState.Closed Then
             db.Open()
         End If
-        str = "select *  from CONTRACT"
+        str = "select *  from CONTRACT order by ContractNo"
         ds2 = obj.returndataset(str)
         Dim count As Integer
         count = ds2.Tables(0).Rows.Count
+        db.Close()
         If count = 0 Then
             txtconno.Text = 1
         Else
@@ -446,6 +449,7 @@ Public Class Contract
         End If
         adp = New OleDbDataAdapter("select ContractNo from CONTRACT  ORDER BY ContractNo", db)
         adp.Fill(ds, "CONTRACT")
+        db.Close()
 
         ' The index advances before the bounds check and is not rolled back. With 3 contracts
         ' (rows 0 to 2), Next at row 2 leaves the index at 3 and disables nextbtn. A following
@@ -560,6 +564,7 @@ Public Class Contract
         nextbtn.Enabled = True
         adp = New OleDbDataAdapter("select ContractNo from CONTRACT   ORDER BY ContractNo", db)
         adp.Fill(ds, "CONTRACT")
+        db.Close()
 
         agentindex = agentindex - 1
 
@@ -627,13 +632,18 @@ Public Class Contract
             com.Parameters.AddWithValue("CompanySignedby", TextBox3.Text)
             com.Parameters.AddWithValue("CompanySigneddate", DateTimePicker2.Text)
             com.Parameters.AddWithValue("ContractNo", txtconno.Text)
-            com.ExecuteNonQuery()
+            Try
+                com.ExecuteNonQuery()
 
-            ' The count from ExecuteNonQuery is not checked, so this message also shows when no
-            ' row has the entered number.
-            MessageBox.Show("Update done", "Message")
+                ' The count from ExecuteNonQuery is not checked, so this message also shows when no
+                ' row has the entered number.
+                MessageBox.Show("Update done", "Message")
 
-            db.Close()
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            Finally
+                db.Close()
+            End Try
 
         End If
 
@@ -666,8 +676,8 @@ Public Class Contract
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+        Dim readr As OleDbDataReader = Nothing
         Try
-            Dim readr As OleDbDataReader
             Dim comd As OleDbCommand
             db = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory & "\welvibex.mdb;User Id=;Password=;")
             If db.State = ConnectionState.Closed Then
@@ -715,6 +725,9 @@ Public Class Contract
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+        Finally
+            If readr IsNot Nothing Then readr.Close()
+            db.Close()
         End Try
 
     End Sub
