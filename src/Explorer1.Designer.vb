@@ -187,8 +187,8 @@ Partial Class Explorer1
         Me.WebBrowser1.Name = "WebBrowser1"
         Me.WebBrowser1.Size = New System.Drawing.Size(835, 420)
         Me.WebBrowser1.TabIndex = 1
-        Me.WebBrowser1.Url = New System.Uri("C:\Documents and Settings\Administrator\My Documents\Visual Studio 2005\Projects\Win" & _
-                "dowsApplication1\WindowsApplication1\HTMLPage2.htm", System.UriKind.Absolute)
+        Me.WebBrowser1.Url = New System.Uri(System.IO.Path.Combine(System.Windows.Forms.Application.StartupPath, _
+                "HTMLPage2.htm"), System.UriKind.Absolute)
         '
         'Explorer1
         '
