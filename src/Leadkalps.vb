@@ -39,13 +39,13 @@ Public Class Leadkalps
 
             Dim ds9 As New DataSet
             ADP = New OleDbDataAdapter("select LeadNo from LEAD order by LeadNo ", db)
-            ADP.Fill(ds2, "LEAD")
+            ADP.Fill(ds9, "LEAD")
 
-            Dim num As Integer = ds2.Tables(0).Rows.Count
+            Dim num As Integer = ds9.Tables(0).Rows.Count
 
             ' Each lead number becomes one entry in the search list, in LeadNo order.
             For i = 0 To num - 1
-                ComboBox1.Items.Add(ds2.Tables(0).Rows(i)(0).ToString)
+                ComboBox1.Items.Add(ds9.Tables(0).Rows(i)(0).ToString)
             Next
 
         Catch ex As Exception
@@ -101,15 +101,16 @@ Public Class Leadkalps
             db.Open()
         End If
 
-        str = "select *  from LEAD"
+        str = "select *  from LEAD order by LeadNo"
         ds2 = obj.returndataset(str)
+        db.Close()
         count = ds2.Tables(0).Rows.Count
         If count = 0 Then
             txtld.Text = 1
         Else
-            ' The next lead number is the first column of the last row as returned, plus one. If
-            ' the last LeadNo is "7", this shows "8". A non-numeric value there makes Int32.Parse
-            ' throw.
+            ' The next lead number is the first column of the last row, in LeadNo order, plus one.
+            ' If the last LeadNo is "7", this shows "8". A non-numeric value there makes
+            ' Int32.Parse throw.
             txtld.Text = (Int32.Parse(ds2.Tables(0).Rows((count - 1)).Item(0)) + 1).ToString
         End If
     End Sub
@@ -221,6 +222,7 @@ Public Class Leadkalps
             Dim nextadd As Integer = ds.Tables(0).Rows.Count
             nextadd = nextadd + 1
             Dim comd As New OleDb.OleDbCommand
+            db.Close()
             db = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory() & "\welvibex.mdb;User Id=;Password=;")
             If db.State = ConnectionState.Closed Then
                 db.Open()
@@ -253,7 +255,12 @@ Public Class Leadkalps
 
             ' After a successful insert, every field except txtld is cleared. txtld is reassigned
             ' by setdata below.
-            comd.ExecuteNonQuery()
+            Try
+                comd.ExecuteNonQuery()
+            Catch
+                db.Close()
+                Throw
+            End Try
             MessageBox.Show("Data successfully saved", "Message")
             txtlo.Text = ""
             txtfn.Text = ""
@@ -337,6 +344,7 @@ Public Class Leadkalps
                 txtcountry.Text = dr(21).ToString
             End While
             dr.Close()
+            db.Close()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -496,7 +504,7 @@ Public Class Leadkalps
             db.Open()
         End If
 
-        str = "select *  from LEAD"
+        str = "select *  from LEAD order by LeadNo"
         ds2 = obj.returndataset(str)
         count = ds2.Tables(0).Rows.Count
 
@@ -558,6 +566,7 @@ Public Class Leadkalps
             agentdatafnc(agentindex)
 
         End If
+        db.Close()
     End Sub
     ''' <summary>
     ''' Loads the lead at position agentindex from a LeadNo-ordered query. This is the same order
@@ -651,6 +660,7 @@ Public Class Leadkalps
 
 
         End If
+        db.Close()
     End Sub
 
     Private Sub txttitle_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txttitle.TextChanged
