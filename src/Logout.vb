@@ -114,6 +114,9 @@ Public Class Logout
             main_form.c.Hide()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            db.Close()
+            db.Dispose()
         End Try
 
         ' This runs after the catch as well, so the dialog closes whether or not logout succeeded.
