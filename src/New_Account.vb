@@ -55,10 +55,10 @@ Public Class New_Account
             Dim dssub As New DataSet
 
             MyDataAdapter1 = New OleDbDataAdapter("select AccountNo from ACCOUNT order by AccountNo ", db)
-            MyDataAdapter1.Fill(ds2, "ACCOUNT")
-            Dim count As Integer = ds2.Tables(0).Rows.Count
+            MyDataAdapter1.Fill(dssub, "ACCOUNT")
+            Dim count As Integer = dssub.Tables(0).Rows.Count
             For i As Integer = 0 To count - 1
-                ComboBox1.Items.Add(ds2.Tables(0).Rows(i)(0).ToString())
+                ComboBox1.Items.Add(dssub.Tables(0).Rows(i)(0).ToString())
             Next
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -80,7 +80,7 @@ Public Class New_Account
             db.Open()
         End If
         Dim number, number1 As Integer
-        str = "select *  from ACCOUNT"
+        str = "select *  from ACCOUNT order by AccountNo"
         ds2 = obj.returndataset(str)
         number = ds2.Tables(0).Rows.Count
         If (number = 0) Then
@@ -90,10 +90,11 @@ Public Class New_Account
         Else
 
             ' The next number is taken from the last row in the order the query returns. The query
-            ' has no ORDER BY. For example, if that last row's AccountNo is 41, the box shows 42.
+            ' orders by AccountNo. For example, if that last row's AccountNo is 41, the box shows 42.
             ' Integer.Parse throws if that first column is not whole-number text.
             Txtaccno.Text = Integer.Parse(ds2.Tables(0).Rows(number - 1)(0)) + 1
         End If
+        db.Close()
     End Sub
     ''' <summary>
     ''' Reloads ComboBox1 with all account numbers in ascending order, for picking a record
@@ -200,6 +201,7 @@ Public Class New_Account
             row = ds.Tables(0).Rows.Count
 
             row = row + 1
+            db.Close()
 
             Dim com As New OleDbCommand
 
@@ -334,6 +336,7 @@ Public Class New_Account
         Else
             agentdatafnc(agentindex)
         End If
+        db.Close()
 
     End Sub
 
@@ -396,6 +399,8 @@ Public Class New_Account
             dr.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+        Finally
+            db.Close()
         End Try
     End Sub
 
@@ -436,6 +441,7 @@ Public Class New_Account
         Else
             agentdatafnc(agentindex)
         End If
+        db.Close()
     End Sub
 
     ''' <summary>
@@ -536,10 +542,12 @@ Public Class New_Account
             For Each value As String In New String() {Txtaccowner.Text, txtaccname.Text, Cmbtype.Text, Txtaccsite.Text, Txtparacc.Text, Cmbindustry.Text, Txtannrev.Text, txtphone.Text, Txtfax.Text, Txtwww.Text, Cmbrating.Text, Txttccker.Text, Txtownersh.Text, Txtsiccode.Text, Txtemploy.Text, txtbillstreet.Text, txtsstreet.Text, txtbillcity.Text, txtscity.Text, txtbstate.Text, txtsstate.Text, txtbzip.Text, txtszip.Text, txtbcountry.Text, txtscountry.Text, txtdescr.Text, Txtaccno.Text}
                 com1.Parameters.AddWithValue("?", value)
             Next
-            com1.ExecuteNonQuery()
-
-            ' The message shows regardless of how many rows ExecuteNonQuery reports changed.
-            MessageBox.Show("Update done", "Message")
+            ' The success message shows only when ExecuteNonQuery reports a changed row.
+            If com1.ExecuteNonQuery() > 0 Then
+                MessageBox.Show("Update done", "Message")
+            Else
+                MessageBox.Show("No saved account has this Account Number. Save it first.", "Message")
+            End If
             db.Close()
         End If
 
@@ -560,7 +568,7 @@ Public Class New_Account
         Dim ds As DataSet
         Dim number, number1, cc As Integer
         Dim sta As Boolean
-        str = "select *  from ACCOUNT"
+        str = "select *  from ACCOUNT order by AccountNo"
         ds2 = obj.returndataset(str)
         number = ds2.Tables(0).Rows.Count
         If (number = 0) Then
@@ -570,6 +578,7 @@ Public Class New_Account
 
             Txtaccno.Text = Integer.Parse(ds2.Tables(0).Rows(number - 1)(0)) + 1
         End If
+        db.Close()
         Txtaccowner.Text = ""
         txtaccname.Text = ""
         Cmbtype.Text = ""
