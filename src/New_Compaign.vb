@@ -42,16 +42,18 @@ Public Class New_Compaign
 
             da = New OleDbDataAdapter("select CampaignNo from CAMPAIGN order by CampaignNo ", db)
 
-            da.Fill(ds2, "CAMPAIGN")
+            da.Fill(ds, "CAMPAIGN")
 
             ' The lookup list holds campaign numbers as text, in CampaignNo order. Selecting one
             ' queries by that text.
-            Dim count As Integer = ds2.Tables(0).Rows.Count
+            Dim count As Integer = ds.Tables(0).Rows.Count
             For j As Integer = 0 To count - 1
-                Me.ComboBox1.Items.Add(ds2.Tables(0).Rows(j)(0).ToString())
+                Me.ComboBox1.Items.Add(ds.Tables(0).Rows(j)(0).ToString())
             Next
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            db.Close()
         End Try
     End Sub
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
@@ -89,6 +91,8 @@ Public Class New_Compaign
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+        Finally
+            db.Close()
         End Try
     End Sub
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -123,9 +127,12 @@ Public Class New_Compaign
         com.Parameters.AddWithValue("?", Me.Txtbugcost.Text)
         com.Parameters.AddWithValue("?", Me.Txtactcost.Text)
         com.Parameters.AddWithValue("?", Me.Txtcampno.Text)
-        com.ExecuteNonQuery()
-        MessageBox.Show("Update done", "Message")
-        db.Close()
+        Try
+            com.ExecuteNonQuery()
+            MessageBox.Show("Update done", "Message")
+        Finally
+            db.Close()
+        End Try
     End Sub
     Private Sub Button10_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         newcomp.Button10.Enabled = True
@@ -140,17 +147,18 @@ Public Class New_Compaign
         If db.State = ConnectionState.Closed Then
             db.Open()
         End If
-        Me.str = "select *  from CAMPAIGN"
+        Me.str = "select *  from CAMPAIGN order by CampaignNo"
 
         Me.ds2 = obj.returndataset(Me.str)
+        db.Close()
         Dim totalrows As Integer = Me.ds2.Tables(0).Rows.Count
         If (totalrows = 0) Then
             ' An empty table starts numbering at 1.
             Me.Txtcampno.Text = 1
         Else
-            ' The next campaign number is the first column of the last returned row plus one. For
-            ' example, if that row holds "7", the box shows 8. Integer.Parse throws if that cell
-            ' is not a whole number.
+            ' The next campaign number is the first column of the last row, in CampaignNo order,
+            ' plus one. For example, if that row holds "7", the box shows 8. Integer.Parse throws if
+            ' that cell is not a whole number.
             totalrows = Integer.Parse(CStr(Me.ds2.Tables(0).Rows(totalrows - 1)(0))) + 1
             Me.Txtcampno.Text = totalrows.ToString()
         End If
@@ -235,6 +243,7 @@ Public Class New_Compaign
             Dim total As Integer = campaignData.Tables(0).Rows.Count
             total = total + 1
             Dim com1 As New OleDbCommand
+            db.Close()
             db = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory & "\welvibex.mdb;User Id=;Password=;")
             If db.State = ConnectionState.Closed Then
                 db.Open()
@@ -256,11 +265,16 @@ Public Class New_Compaign
             com1.Parameters.AddWithValue("?", Me.Txtexrev.Text)
             com1.Parameters.AddWithValue("?", Me.Txtbugcost.Text)
             com1.Parameters.AddWithValue("?", Me.Txtactcost.Text)
-            com1.ExecuteNonQuery()
-            ' CAMPAIGNHOME is emptied completely after each insert. It runs only if the insert
-            ' above did not throw.
-            com1 = New OleDbCommand("delete from CAMPAIGNHOME ", db)
-            com1.ExecuteNonQuery()
+            Try
+                com1.ExecuteNonQuery()
+                ' CAMPAIGNHOME is emptied completely after each insert. It runs only if the insert
+                ' above did not throw.
+                com1 = New OleDbCommand("delete from CAMPAIGNHOME ", db)
+                com1.ExecuteNonQuery()
+            Catch
+                db.Close()
+                Throw
+            End Try
             MessageBox.Show("Data successfully saved", "Message")
             Panel4.Visible = False
             ' Txtcampno and the two dates are not cleared here. setdata below puts the next number
@@ -293,9 +307,10 @@ Public Class New_Compaign
         If db.State = ConnectionState.Closed Then
             db.Open()
         End If
-        Me.str = "select *  from CAMPAIGN"
+        Me.str = "select *  from CAMPAIGN order by CampaignNo"
 
         Me.ds2 = obj.returndataset(Me.str)
+        db.Close()
         Dim totalrows As Integer = Me.ds2.Tables(0).Rows.Count
         If (totalrows = 0) Then
             Me.Txtcampno.Text = 1
@@ -366,9 +381,10 @@ Public Class New_Compaign
         If db.State = ConnectionState.Closed Then
             db.Open()
         End If
-        Me.str = "select *  from CAMPAIGN"
+        Me.str = "select *  from CAMPAIGN order by CampaignNo"
 
         Me.ds2 = obj.returndataset(Me.str)
+        db.Close()
         Dim totalrows As Integer = Me.ds2.Tables(0).Rows.Count
         If (totalrows = 0) Then
             Me.Txtcampno.Text = 1
@@ -424,6 +440,7 @@ Public Class New_Compaign
 
 
         adp.Fill(ds, "CAMPAIGN")
+        db.Close()
         ' agentindex starts at 0 and is moved before the bounds check. With 3 rows, clicks load
         ' rows 1 and 2. The third click makes it 3, which disables this button, and a following
         ' Previous click drops it to 2 and shows the last row again.
