@@ -429,7 +429,7 @@ Public Class New_Product
         ' If that directory changes, a different welvibex.mdb is opened, or the open fails.
         db = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + System.IO.Directory.GetCurrentDirectory() + "\welvibex.mdb;User Id=;Password=;")
         Dim ds As New DataSet
-        da1 = New OleDbDataAdapter("select * from PRODUCT", db)
+        da1 = New OleDbDataAdapter("select * from PRODUCT order by ProductNo", db)
         da1.Fill(ds, "PRODUCT")
 
         Dim countx As Integer = ds.Tables(0).Rows.Count
@@ -496,6 +496,7 @@ Public Class New_Product
             count_end = ds1.Tables(0).Rows.Count()
             count_end = (count_end + 1)
             com = New OleDbCommand
+            db.Close()
             db = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + System.IO.Directory.GetCurrentDirectory() + "\welvibex.mdb;User Id=;Password=;")
             If db.State = ConnectionState.Closed Then
                 db.Open()
@@ -519,11 +520,8 @@ Public Class New_Product
             txtprcode.BackColor = Color.White
             ' getdata runs after the insert so the new row is counted when the next number is
             ' computed.
-            getdata()
             db.Close()
-            If db.State = ConnectionState.Closed Then
-                db.Open()
-            End If
+            getdata()
         End If
 
     End Sub
@@ -562,7 +560,7 @@ Public Class New_Product
                     ' commands do not share a transaction. If the delete fails, the bin row stays
                     ' and the Catch ends the loop.
                     com4 = New OleDbCommand("insert into RECYCLEBIN(Name,Source,DeleteDate) values(?,?,?)", db)
-                    com4.Parameters.AddWithValue("?", Convert.ToString(drx.Cells(3).Value))
+                    com4.Parameters.AddWithValue("?", Convert.ToString(drx.Cells(2).Value))
                     com4.Parameters.AddWithValue("?", Label_title.Text)
                     ' The delete date is stored as a short-date string in the current culture.
                     com4.Parameters.AddWithValue("?", Date.Today.Date.ToShortDateString)
@@ -577,9 +575,6 @@ Public Class New_Product
 
             Next
             db.Close()
-            If db.State = ConnectionState.Closed Then
-                db.Open()
-            End If
             str = "select * from PRODUCT  "
             ds2 = obj.returndataset(str)
             ' The grid is reloaded with every product after a delete, whichever view was chosen
@@ -587,6 +582,8 @@ Public Class New_Product
             DataGridView1.DataSource = ds2.Tables(0)
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            db.Close()
         End Try
     End Sub
 
@@ -682,6 +679,7 @@ Public Class New_Product
                             prod.cmbprfamily.Text = dr_update(6).ToString
                             prod.Chkactive.Text = dr_update(7).ToString
                         End While
+                        dr_update.Close()
                     End If
                 Next
             Else
@@ -689,6 +687,8 @@ Public Class New_Product
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            db.Close()
         End Try
 
     End Sub
