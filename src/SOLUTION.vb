@@ -562,10 +562,6 @@ Public Class SOLUTION
 
             db.Close()
 
-            If db.State = ConnectionState.Closed Then
-                db.Open()
-            End If
-
             ' The grid is always reloaded with the full list here, even when the "Last 3" view was
             ' showing.
             str = "select * from SOLUTION  "
@@ -575,6 +571,8 @@ Public Class SOLUTION
         Catch ex As Exception
             MsgBox(ex.Message)
 
+        Finally
+            db.Close()
         End Try
     End Sub
 
@@ -637,6 +635,7 @@ Public Class SOLUTION
 
 
                         End While
+                        rd.Close()
 
 
                     End If
@@ -648,6 +647,8 @@ Public Class SOLUTION
         Catch ex As Exception
             MsgBox(ex.Message)
 
+        Finally
+            db.Close()
         End Try
 
 
@@ -693,7 +694,7 @@ Public Class SOLUTION
     Public Sub getdata()
         db = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Directory.GetCurrentDirectory() & "\welvibex.mdb;User Id=;Password=;")
         Dim ds As New DataSet
-        da1 = New OleDbDataAdapter("select * from SOLUTION", db)
+        da1 = New OleDbDataAdapter("select * from SOLUTION order by SolutionNo", db)
         da1.Fill(ds, "SOLUTION")
         Dim count As Integer = ds.Tables(0).Rows.Count
         If count = 0 Then
@@ -762,7 +763,7 @@ Public Class SOLUTION
                     MessageBox.Show("This Accountno  already exists, use a different no.", "Message", MessageBoxButtons.OK)
                     Txtaccno.Focus()
 
-
+                    db.Close()
                     Exit Sub
                 End If
 
@@ -797,9 +798,6 @@ Public Class SOLUTION
         Call getdata()
 
         db.Close()
-        If db.State = ConnectionState.Closed Then
-            db.Open()
-        End If
 
 
     End Sub
