@@ -85,6 +85,8 @@ Public Class addnewuser
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            db.Close()
         End Try
     End Sub
 
