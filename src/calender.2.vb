@@ -103,66 +103,66 @@ Partial Public Class calender
             y = 6
             z = 270
         ElseIf Label15.Text = "3" And Label4.Text = "1" Then
-            y = 110
+            y = 115
             z = 270
         ElseIf Label15.Text = "3" And Label4.Text = "2" Then
-            y = 210
+            y = 230
             z = 270
         ElseIf Label15.Text = "3" And Label4.Text = "3" Then
-            y = 310
+            y = 345
             z = 270
         ElseIf Label15.Text = "3" And Label4.Text = "4" Then
-            y = 410
+            y = 460
             z = 270
         ElseIf Label15.Text = "3" And Label4.Text = "5" Then
-            y = 510
+            y = 575
             z = 270
         ElseIf Label15.Text = "3" And Label4.Text = "6" Then
-            y = 610
+            y = 690
             z = 270
 
         ElseIf Label15.Text = "4" And Label4.Text = "0" Then
             y = 6
             z = 345
         ElseIf Label15.Text = "4" And Label4.Text = "1" Then
-            y = 110
+            y = 115
             z = 345
         ElseIf Label15.Text = "4" And Label4.Text = "2" Then
-            y = 210
+            y = 230
             z = 345
         ElseIf Label15.Text = "4" And Label4.Text = "3" Then
-            y = 310
+            y = 345
             z = 345
         ElseIf Label15.Text = "4" And Label4.Text = "4" Then
-            y = 410
+            y = 460
             z = 345
         ElseIf Label15.Text = "4" And Label4.Text = "5" Then
-            y = 510
+            y = 575
             z = 345
         ElseIf Label15.Text = "4" And Label4.Text = "6" Then
-            y = 610
+            y = 690
             z = 345
 
         ElseIf Label15.Text = "5" And Label4.Text = "0" Then
             y = 6
             z = 380
         ElseIf Label15.Text = "5" And Label4.Text = "1" Then
-            y = 15
+            y = 115
             z = 380
         ElseIf Label15.Text = "5" And Label4.Text = "2" Then
-            y = 30
+            y = 230
             z = 380
         ElseIf Label15.Text = "5" And Label4.Text = "3" Then
-            y = 45
+            y = 345
             z = 380
         ElseIf Label15.Text = "5" And Label4.Text = "4" Then
-            y = 60
+            y = 460
             z = 380
         ElseIf Label15.Text = "5" And Label4.Text = "5" Then
-            y = 75
+            y = 575
             z = 380
         ElseIf Label15.Text = "5" And Label4.Text = "6" Then
-            y = 90
+            y = 690
             z = 380
 
         End If
