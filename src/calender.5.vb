@@ -27,7 +27,8 @@ Partial Public Class calender
 
     ''' <summary>
     ''' Saves the note typed in RichTextBox1. In "editmonth" mode it updates or deletes the clicked
-    ''' note; otherwise it inserts a new note for the selected grid cell.
+    ''' note; in "editlist" mode it updates the selected list note; otherwise it inserts a new note
+    ''' for the selected grid cell.
     ''' </summary>
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         If strOp = "editmonth" Then
@@ -50,12 +51,32 @@ Partial Public Class calender
                 ' control until another note is clicked.
                 textbox.Dispose()
             End If
-            cmd.ExecuteNonQuery()
-            conn.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                conn.Close()
+            End Try
 
             getdata()
             gettm()
             ' Resetting strOp makes the next save insert a new note again.
+            strOp = ""
+            Panel1.SendToBack()
+            Exit Sub
+        End If
+        If strOp = "editlist" Then
+            Dim li As Integer = ListBox1.SelectedIndex
+            conn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory & "\Welvibex.mdb"
+            cmd = New OleDbCommand("update daytab set notetext=? where noteno=?", conn)
+            cmd.Parameters.AddWithValue("@notetext", RichTextBox1.Text)
+            cmd.Parameters.AddWithValue("@noteno", ListBox2.Items(li))
+            conn.Open()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                conn.Close()
+            End Try
+            ListBox1.Items(li) = RichTextBox1.Text
             strOp = ""
             Panel1.SendToBack()
             Exit Sub
@@ -244,8 +265,8 @@ Partial Public Class calender
         ' This builds the first day of month d as month/1/year. For example, d in March gives
         ' "3/1/" plus the year.
         st = d.Month & "/1/" & d.Year
-        getday(DateTime.Parse(st))
-        an(getday(CDate(st)))
+        getday(DateTime.Parse(st, System.Globalization.CultureInfo.InvariantCulture))
+        an(getday(DateTime.Parse(st, System.Globalization.CultureInfo.InvariantCulture)))
         getdata()
 
         gettm()
