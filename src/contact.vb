@@ -80,7 +80,9 @@ Partial Public Class contact
             For i = 0 To cp - 1
                 ComboBox1.Items.Add(ds.Tables(0).Rows(i)(0).ToString())
             Next
+            db.Close()
         Catch ex As Exception
+            db.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -156,8 +158,9 @@ Partial Public Class contact
         If db.State = ConnectionState.Closed Then
             db.Open()
         End If
-        str = "select *  from CONTACT"
+        str = "select *  from CONTACT order by ContactNo"
         ds2 = obj.returndataset(str)
+        db.Close()
 
         Dim count As Integer
 
@@ -165,9 +168,9 @@ Partial Public Class contact
         If count = 0 Then
             Me.Txtcontno.Text = 1
         Else
-            ' The proposed number is one more than the first column of the last row returned; a
-            ' last row of 41 gives "42". An empty table gives 1, and Int32.Parse throws if that
-            ' value is not an integer.
+            ' The proposed number is one more than the first column of the last row, in ContactNo
+            ' order; a last row of 41 gives "42". An empty table gives 1, and Int32.Parse throws if
+            ' that value is not an integer.
             Me.Txtcontno.Text = (Int32.Parse(ds2.Tables(0).Rows(count - 1).Item(0)) + 1).ToString()
         End If
 
@@ -245,6 +248,7 @@ Partial Public Class contact
                     ' Every existing row is compared with the typed number, and the save stops at
                     ' the first match, before anything is written.
                     If Txtcontno.Text = ds.Tables(0).Rows(i)(0) Then
+                        db.Close()
                         MessageBox.Show("This Contact Number  already exists, use a different Contact Number .", "Message", MessageBoxButtons.OK)
                         Txtcontno.Focus()
 
@@ -261,6 +265,7 @@ Partial Public Class contact
             cont = cont + 1
 
             Dim cmd As New OleDbCommand
+            db.Close()
             db = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory & "\welvibex.mdb" & ";User Id=;Password=;")
             Call db.Open()
             ' Birthdate is sent as dtp1's displayed text, which with the Short format follows the
@@ -506,9 +511,10 @@ Partial Public Class contact
                 cmd.Parameters.AddWithValue("?", fieldValue)
             Next
             cmd.ExecuteNonQuery()
-            MessageBox.Show("Update done", "Message")
             db.Close()
+            MessageBox.Show("Update done", "Message")
         Catch ex As Exception
+            db.Close()
             MsgBox(ex.Message)
 
         End Try
@@ -527,8 +533,9 @@ Partial Public Class contact
         If db.State = ConnectionState.Closed Then
             db.Open()
         End If
-        str = "select *  from CONTACT"
+        str = "select *  from CONTACT order by ContactNo"
         ds2 = obj.returndataset(str)
+        db.Close()
 
         Dim count As Integer
 
@@ -685,7 +692,9 @@ Partial Public Class contact
                 Me.optxt.Text = reader(27).ToString
             End While
             reader.Close()
+            db.Close()
         Catch ex As Exception
+            db.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub
