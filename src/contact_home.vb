@@ -53,7 +53,7 @@ Public Class contact_home
         Dim ds As New DataSet
 
         ' Fill opens and closes the connection by itself, so db does not need to be opened here.
-        da1 = New OleDb.OleDbDataAdapter("select * from CONTACT", db)
+        da1 = New OleDb.OleDbDataAdapter("select * from CONTACT order by ContactNo", db)
 
         da1.Fill(ds, "CONTACT")
         Dim num As Integer = ds.Tables(0).Rows.Count
@@ -156,6 +156,7 @@ Public Class contact_home
 
             Dim com1 As New OleDb.OleDbCommand
 
+            db.Close()
             db = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory() & "\welvibex.mdb" & ";User Id=;Password=;")
 
             If db.State = ConnectionState.Closed Then
@@ -192,12 +193,8 @@ Public Class contact_home
             Txtemail.BackColor = Color.White
             ' Re-reads CONTACT so the box moves past the number just saved. After saving 42 it
             ' shows 43, provided the new row comes back last.
-            getdata()
             db.Close()
-
-            If db.State = ConnectionState.Closed Then
-                db.Open()
-            End If
+            getdata()
         End If
     End Sub
 
@@ -1043,9 +1040,6 @@ Public Class contact_home
             Next
 
             db.Close()
-            If db.State = ConnectionState.Closed Then
-                db.Open()
-            End If
             ' After the move the grid shows every contact, whichever view was chosen. str changes
             ' too, which affects Button5's export.
             str = "select * from CONTACT "
@@ -1056,6 +1050,8 @@ Public Class contact_home
             DataGridView1.ForeColor = Color.Black
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            db.Close()
         End Try
 
     End Sub
@@ -1200,6 +1196,7 @@ Public Class contact_home
 
                             Loop
                         End If
+                        reader.Close()
                     End If
                 Next
 
@@ -1210,6 +1207,8 @@ Public Class contact_home
         Catch ex As Exception
             MsgBox(ex.Message)
 
+        Finally
+            db.Close()
         End Try
 
     End Sub
@@ -1573,8 +1572,8 @@ Public Class contact_home
         Dim da1 As New OleDb.OleDbDataAdapter
 
         db = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory() & "\welvibex.mdb" & ";User Id=;Password=;")
-        ' Fixed six-column list; A4 is AccountName.
-        da1 = New OleDb.OleDbDataAdapter("select AccountName,Department,ReportTo,Phone,EmailId,MailingCity from CONTACT  ", db)
+        ' Same columns and order as the Contact Name report query.
+        da1 = New OleDb.OleDbDataAdapter("select FirstName,LastName,ContactNo,phone,Title,Lead,Birthdate,Assistants from CONTACT  ", db)
         da1.Fill(ds1, "CONTACT" & ComboBox5.Text & "")
         Dim i As Integer, j As Integer
         For i = 5 To ds1.Tables(0).Rows.Count + 4

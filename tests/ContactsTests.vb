@@ -56,7 +56,7 @@ Public Class ContactsTests
                             Choose(screen.Combobox3, 0)
                             Assert.Contains(Exported(Sub() screen.Button11.PerformClick()), Function(l) l.Contains("Title1"))
                             Choose(screen.Combobox3, 1)
-                            Assert.Contains(Exported(Sub() screen.Button12.PerformClick()), Function(l) l.Contains("Dept2"))
+                            Assert.Contains(Exported(Sub() screen.Button12.PerformClick()), Function(l) l.Contains("Last2"))
                         End Sub)
     End Sub
 
