@@ -240,7 +240,7 @@ Public Class invoice_home
         db = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory & "\welvibex.mdb" & _
   ";User Id=;Password=;")
         Dim ds As New DataSet
-        da1 = New OleDbDataAdapter("select * from INVOICE", db)
+        da1 = New OleDbDataAdapter("select * from INVOICE order by Orderno", db)
         da1.Fill(ds, "INVOICE")
         Dim c As Int32 = ds.Tables(0).Rows.Count
         If c = 0 Then
@@ -327,6 +327,7 @@ Public Class invoice_home
         t += 1
         Dim combk As OleDb.OleDbCommand
         combk = New OleDb.OleDbCommand()
+        db.Close()
         db = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory & "\welvibex.mdb" & _
                         ";User Id=;Password=;")
         If db.State = ConnectionState.Closed Then
@@ -359,6 +360,7 @@ Public Class invoice_home
         If db.State = ConnectionState.Closed Then
             db.Open()
         End If
+        db.Close()
     End Sub
 
     Private Sub Button7_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.MouseEnter
@@ -513,15 +515,14 @@ Public Class invoice_home
                 End If
             Next
             db.Close()
-            If db.State = ConnectionState.Closed Then
-                db.Open()
-            End If
             str = "select * from INVOICE  "
             ' Rebinds to the full INVOICE list by table index, whatever view was showing before.
             ds2 = obj.returndataset(str)
             DataGridView1.DataSource = ds2.Tables(0)
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            db.Close()
         End Try
 
     End Sub
@@ -597,6 +598,7 @@ Public Class invoice_home
                             invoice1.Txttotal.Text = reader.Item(20).ToString
 
                         End While
+                        reader.Close()
                     End If
                 Next
             Else
@@ -605,6 +607,8 @@ Public Class invoice_home
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            db.Close()
         End Try
     End Sub
 
