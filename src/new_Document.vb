@@ -48,14 +48,15 @@ Public Class new_Document
         If db.State = ConnectionState.Closed Then
             db.Open()
         End If
-        str = "select *  from TASK"
+        str = "select *  from TASK order by TaskNo"
         ds2 = obj.returndataset(str)
+        db.Close()
         Dim count As Integer = ds2.Tables(0).Rows.Count
         ' An empty table starts numbering at 1.
         If (count = 0) Then
             Me.Txttno.Text = 1
         Else
-            ' The next number is the first column of the last row returned plus one, not the
+            ' The next number is the first column of the last row in TaskNo order plus one, so the
             ' largest number. A last row of 7 gives 8. Integer.Parse throws if that column is not
             ' integer text.
             Me.Txttno.Text = DirectCast(Integer.Parse(ds2.Tables(0).Rows(count - 1).Item(0)) + 1, Integer).ToString
@@ -90,6 +91,8 @@ Public Class new_Document
             Next
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            db.Close()
         End Try
 
     End Sub
@@ -153,6 +156,7 @@ Public Class new_Document
         da = New OleDbDataAdapter("select * from TASK", db)
         Dim ds As New DataSet
         da.Fill(ds)
+        db.Close()
         Me.BindingContext.Item(ds).Position = 1
         Dim numrows As Integer
         numrows = BindingContext(ds).Count
@@ -195,7 +199,11 @@ Public Class new_Document
         com.Parameters.AddWithValue("@Email", Txtemail.Text)
         com.Parameters.AddWithValue("@Comments", Txtcomment.Text)
 
-        com.ExecuteNonQuery()
+        Try
+            com.ExecuteNonQuery()
+        Finally
+            db.Close()
+        End Try
         MessageBox.Show("Data successfully saved", "Message")
         Txtassigto.Text = ""
         Txtsub.Text = ""
@@ -237,11 +245,11 @@ Public Class new_Document
             Dim i As Integer
 
             da1 = New OleDbDataAdapter("select TaskNo from TASK order by TaskNo ", db)
-            da1.Fill(ds2, "TASK")
+            da1.Fill(ds1, "TASK")
 
-            Dim no_of_rows As Integer = ds2.Tables(0).Rows.Count
+            Dim no_of_rows As Integer = ds1.Tables(0).Rows.Count
             For i = 0 To no_of_rows - 1
-                ComboBox1.Items.Add(ds2.Tables(0).Rows(i).Item(0).ToString)
+                ComboBox1.Items.Add(ds1.Tables(0).Rows(i).Item(0).ToString)
             Next
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -253,7 +261,7 @@ Public Class new_Document
     ''' were.
     ''' </summary>
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
-        Dim dr As OleDbDataReader
+        Dim dr As OleDbDataReader = Nothing
         Dim cm As OleDbCommand
         Try
             db = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory & "\welvibex.mdb;User Id=;Password=;")
@@ -289,6 +297,9 @@ Public Class new_Document
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            db.Close()
         End Try
 
     End Sub
@@ -330,7 +341,11 @@ Public Class new_Document
         com.Parameters.AddWithValue("@TaskNo", Txttno.Text)
 
 
-        com.ExecuteNonQuery()
+        Try
+            com.ExecuteNonQuery()
+        Finally
+            db.Close()
+        End Try
         ' This message appears whatever ExecuteNonQuery returns, including zero rows when no task
         ' has this number.
         MessageBox.Show("Update done", "Message")
@@ -472,8 +487,9 @@ Public Class new_Document
         If db.State = ConnectionState.Closed Then
             db.Open()
         End If
-        str = "select *  from TASK"
+        str = "select *  from TASK order by TaskNo"
         ds2 = obj.returndataset(str)
+        db.Close()
         Dim count As Integer = ds2.Tables(0).Rows.Count
         If (count = 0) Then
             Me.Txttno.Text = 1
