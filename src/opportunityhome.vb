@@ -125,7 +125,7 @@ Public Class opportunityhome
     Public Sub getdata()
         db = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory + "\welvibex.mdb;User Id=;Password=;")
         Dim ds As DataSet = New DataSet
-        da1 = New OleDbDataAdapter("select * from OPPORTUNITY", db)
+        da1 = New OleDbDataAdapter("select * from OPPORTUNITY order by Oppno", db)
         da1.Fill(ds, "OPPORTUNITY")
 
         Dim i As Integer
@@ -241,11 +241,6 @@ Public Class opportunityhome
             ' the next number.
             getdata()
             db.Close()
-
-            If db.State = ConnectionState.Closed Then
-
-                db.Open()
-            End If
 
         End If
     End Sub
@@ -395,6 +390,7 @@ Public Class opportunityhome
                 db.Close()
             End Try
         End If
+        db.Close()
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -791,11 +787,6 @@ Public Class opportunityhome
             Next
             db.Close()
 
-            If db.State = ConnectionState.Closed Then
-
-                db.Open()
-            End If
-
             str = "select * from OPPORTUNITY  "
             ' The grid is rebound to the full list whatever view was active, and the ticks go with
             ' the old rows.
@@ -922,8 +913,10 @@ Public Class opportunityhome
                             new_opportunity.Txtnextst.Text = dr1(11).ToString
                             new_opportunity.destxt.Text = dr1(12).ToString
                         End While
+                        dr1.Close()
                     End If
                 Next
+                db.Close()
             Else
                 MsgBox("Select only one row for editing")
             End If
