@@ -28,7 +28,7 @@ Public Class product
     Public Sub setdata()
         db = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Directory.GetCurrentDirectory & "\welvibex.mdb;User Id=;Password=;")
         If db.State = ConnectionState.Closed Then db.Open()
-        str = "select *  from PRODUCT"
+        str = "select *  from PRODUCT order by ProductNo"
         ds2 = (obj.returndataset(str))
         Dim rowCounter As Integer = ds2.Tables(0).Rows.Count
         If rowCounter = 0 Then
@@ -39,6 +39,7 @@ Public Class product
             ' integer.
             txtprno.Text = (Integer.Parse(ds2.Tables(0).Rows(rowCounter - 1).Item(0)) + 1).ToString
         End If
+        db.Close()
     End Sub
     Public Sub metdata()
 
@@ -62,6 +63,8 @@ Public Class product
             Next
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            db.Close()
         End Try
     End Sub
 
@@ -116,6 +119,7 @@ Public Class product
             rowCount += 1
 
             Dim com2 As New OleDbCommand
+            db.Close()
             db = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Directory.GetCurrentDirectory & "\welvibex.mdb;User Id=;Password=;")
             db.Open()
             ' OLE DB binds ? placeholders by position, not by name, so the parameters below must
@@ -156,12 +160,12 @@ Public Class product
             Dim da2 As New OleDbDataAdapter
             Dim ds4 As New DataSet
             da2 = New OleDbDataAdapter("select ProductNo from PRODUCT" & " order by ProductNo ", db)
-            da2.Fill(ds2, "PRODUCT")
+            da2.Fill(ds4, "PRODUCT")
             Dim myitem2 As Integer
-            myitem2 = ds2.Tables(0).Rows.Count
+            myitem2 = ds4.Tables(0).Rows.Count
             Dim i As Integer
             For i = 0 To myitem2 - 1
-                ComboBox1.Items.Add(ds2.Tables(0).Rows(i).Item(0).ToString())
+                ComboBox1.Items.Add(ds4.Tables(0).Rows(i).Item(0).ToString())
             Next
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -198,7 +202,7 @@ Public Class product
 
         db = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Directory.GetCurrentDirectory & "\welvibex.mdb;User Id=;Password=;")
         If db.State = ConnectionState.Closed Then db.Open()
-        str = "select *  from PRODUCT"
+        str = "select *  from PRODUCT order by ProductNo"
         ds2 = (obj.returndataset(str))
         Dim rowCounter As Integer = ds2.Tables(0).Rows.Count
         If rowCounter = 0 Then
@@ -207,6 +211,7 @@ Public Class product
             txtprno.Text = (Integer.Parse(ds2.Tables(0).Rows(rowCounter - 1).Item(0)) + 1).ToString
         End If
         txtprna.Text = "" : txtprcode.Text = "" : txtprdescr.Text = "" : cmbprfamily.Text = "" : Chkactive.Text = ""
+        db.Close()
 
     End Sub
 
@@ -332,9 +337,14 @@ Public Class product
             com8.Parameters.AddWithValue("@ProductFamily", cmbprfamily.Text)
             com8.Parameters.AddWithValue("@Active", Chkactive.Text)
             com8.Parameters.AddWithValue("@ProductNo", txtprno.Text)
-            com8.ExecuteNonQuery()
-            MessageBox.Show("Update done", "Message")
-            db.Close()
+            Try
+                com8.ExecuteNonQuery()
+                MessageBox.Show("Update done", "Message")
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            Finally
+                db.Close()
+            End Try
         End If
        
     End Sub
@@ -360,13 +370,14 @@ Public Class product
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+        Dim rdr As OleDbDataReader = Nothing
         Try
             db = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Directory.GetCurrentDirectory & "\welvibex.mdb;User Id=;Password=;")
             If db.State = ConnectionState.Closed Then db.Open()
             Dim com8 As New OleDbCommand
             com8 = New OleDbCommand("select * from PRODUCT" & " where ProductNo=? ORDER BY ProductNo", db)
             com8.Parameters.AddWithValue("@ProductNo", Me.ComboBox1.Text)
-            Dim rdr As OleDbDataReader = com8.ExecuteReader
+            rdr = com8.ExecuteReader
             ' If several rows share the number, the form ends up showing the last one read.
             Do While rdr.Read
                 Me.txtprno.Text = rdr.Item(0).ToString
@@ -379,6 +390,9 @@ Public Class product
             rdr.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+        Finally
+            If rdr IsNot Nothing Then rdr.Close()
+            db.Close()
         End Try
     End Sub
    
