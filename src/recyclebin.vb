@@ -35,6 +35,7 @@ Public Class Recyclebin
         End If
         adp1 = New OleDb.OleDbDataAdapter("select * from RECYCLEBIN", db)
         adp1.Fill(ds, "RECYCLEBIN")
+        db.Close()
         DataGridView1.DataSource = ds.Tables(0)
         DataGridView1.Size = New Size(816, 373)
         DataGridView1.AllowUserToDeleteRows = True
@@ -81,6 +82,7 @@ Public Class Recyclebin
         End If
         adp1 = New OleDb.OleDbDataAdapter("select * from RECYCLEBIN", db)
         adp1.Fill(ds, "RECYCLEBIN")
+        db.Close()
         DataGridView1.DataSource = ds.Tables(0)
         DataGridView1.Size = New Size(816, 373)
         DataGridView1.AllowUserToDeleteRows = True
@@ -103,6 +105,7 @@ Public Class Recyclebin
         adp1 = New OleDb.OleDbDataAdapter("select * from RECYCLEBIN", db)
         ' There is no Clear or Reset here, so Fill adds to whatever ds already holds.
         adp1.Fill(ds, "RECYCLEBIN")
+        db.Close()
         DataGridView1.DataSource = ds.Tables(0)
         DataGridView1.Size = New Size(817, 373)
         ' Index 0 is the designer's Select check box column, and bound columns follow it. The
@@ -122,8 +125,11 @@ Public Class Recyclebin
         DataGridView1.RowHeadersVisible = False
     End Sub
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        ' Rebinding every 25 seconds rebuilds the rows, so ticks in the unbound Select column made
-        ' since the last refresh are lost.
+        ' Rebinding every 25 seconds rebuilds the rows and would lose ticks in the unbound Select
+        ' column, so the refresh waits while any row is ticked.
+        For Each row As DataGridViewRow In DataGridView1.Rows
+            If row.Cells(0).Value = True Then Exit Sub
+        Next
         ds.Clear()
         ds.Reset()
 
@@ -133,6 +139,7 @@ Public Class Recyclebin
         End If
         adp1 = New OleDb.OleDbDataAdapter("select * from RECYCLEBIN", db)
         adp1.Fill(ds, "RECYCLEBIN")
+        db.Close()
         DataGridView1.DataSource = ds.Tables(0)
         DataGridView1.Size = New Size(816, 373)
         DataGridView1.AllowUserToDeleteRows = True
@@ -184,9 +191,6 @@ Public Class Recyclebin
                 End If
             Next
             db.Close()
-            If db.State = ConnectionState.Closed Then
-                db.Open()
-            End If
 
             str = "select * from RECYCLEBIN  "
             ds2 = obj.returndataset(str)
