@@ -230,7 +230,7 @@ Public Class task_home
         ' The same applies in every handler that opens it.
         db = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Directory.GetCurrentDirectory() & "\welvibex.mdb;User Id=;Password=;")
         Dim ds As New DataSet
-        da1 = New OleDbDataAdapter("select * from TASK", db)
+        da1 = New OleDbDataAdapter("select * from TASK order by TaskNo", db)
         da1.Fill(ds, "TASK")
         ' The next task number is one more than the first column of the last row returned, or 1
         ' for an empty table. If the last row holds 41, the box shows 42. That column must parse
@@ -335,11 +335,9 @@ Public Class task_home
             txtcom.BackColor = Color.White
             txtph.BackColor = Color.White
             txtmail.BackColor = Color.White
+            db.Close()
             getdata()
             db.Close()
-            If db.State = ConnectionState.Closed Then
-                db.Open()
-            End If
         End If
     End Sub
    
@@ -418,7 +416,7 @@ Public Class task_home
             Button4.Visible = True
             Label2.Text = "All Tasks"
             ' str keeps the last view query, and the Excel export re-runs it. Both views set the
-            ' same query, so the export holds every task even when the Last 3 view is showing.
+            ' same query; the export keeps only the last three rows when the Last 3 view is showing.
             str = "select * from  TASK "
             ds2 = obj.returndataset(str)
             DataGridView1.DataSource = ds2.Tables.Item("data")
@@ -528,9 +526,6 @@ Public Class task_home
                 End If
             Next
             db.Close()
-            If db.State = ConnectionState.Closed Then
-                db.Open()
-            End If
             ' After deleting, the grid is reloaded with every task, whichever view was showing
             ' before.
             str = "select * from TASK  "
@@ -538,6 +533,8 @@ Public Class task_home
             DataGridView1.DataSource = ds2.Tables(0)
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            db.Close()
         End Try
     End Sub
 
@@ -599,9 +596,11 @@ Public Class task_home
                             task1.Txtemail.Text = da.Item(9).ToString
                             task1.Txtcomment.Text = da.Item(10).ToString
                         Loop
+                        da.Close()
 
                     End If
                 Next
+                db.Close()
             Else
                 MsgBox("Select only one row for editing")
             End If
@@ -672,6 +671,11 @@ Public Class task_home
         db = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Directory.GetCurrentDirectory() & "\welvibex.mdb;User Id=;Password=;")
         da = New OleDbDataAdapter(str, db)
         da.Fill(a, "TASK" + ComboBox5.Text + "")
+        If ComboBox5.SelectedIndex = 1 Then
+            Do While a.Tables(0).Rows.Count > 3
+                a.Tables(0).Rows.RemoveAt(0)
+            Loop
+        End If
         ' Excel cells are 1-based. Headers go on row 4, table row r goes on sheet row r + 5, and
         ' table column c goes on sheet column c + 1. Three rows fill sheet rows 5 to 7, below the
         ' title at B2.
