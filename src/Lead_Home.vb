@@ -222,9 +222,6 @@ Public Class Lead_Home
             getdata()
 
             db.Close()
-            If db.State = ConnectionState.Closed Then
-                db.Open()
-            End If
         End If
     End Sub
     Private Sub cmblead_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmblead.SelectedIndexChanged
@@ -328,7 +325,7 @@ Public Class Lead_Home
 
         db = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & GetCurrentDirectory() & "\welvibex.mdb;User Id=;Password=;")
         Dim ds As New DataSet
-        da1 = New OleDbDataAdapter("select * from LEAD", db)
+        da1 = New OleDbDataAdapter("select * from LEAD order by LeadNo", db)
 
         da1.Fill(ds, "LEAD")
         Dim z As Integer
@@ -341,8 +338,8 @@ Public Class Lead_Home
         Else
 
             ' The next lead number is the first column of the last returned row plus one. For
-            ' example, if the last LeadNo is 41, the box shows 42. There is no ORDER BY, so "last"
-            ' means last as returned. A value that does not parse as an integer throws here, and
+            ' example, if the last LeadNo is 41, the box shows 42. The rows come in LeadNo order, so
+            ' the last is the highest. A value that does not parse as an integer throws here, and
             ' nothing in this method catches it.
             txtfn.Text = (Integer.Parse(ds.Tables(0).Rows((z - 1)).Item(0)) + 1).ToString
 
@@ -950,9 +947,6 @@ Public Class Lead_Home
                 End If
             Next
             db.Close()
-            If db.State = ConnectionState.Closed Then
-                db.Open()
-            End If
 
             ' After deleting, the grid shows the full LEAD table again, whatever view was active
             ' before.

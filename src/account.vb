@@ -75,9 +75,9 @@ Public Class account
     End Sub
     ''' <summary>
     ''' Proposes the next account number as the first column of the last row read, plus one.
-    ''' Example: if that row holds 41, the box shows 42. An empty table gives 1. The query has no
-    ''' ORDER BY, so the result follows on only when the last row returned carries the highest
-    ''' number. Integer.Parse throws when that value is not a whole number.
+    ''' Example: if that row holds 41, the box shows 42. An empty table gives 1. The query orders
+    ''' by AccountNo, so the last row carries the highest number. Integer.Parse throws when that
+    ''' value is not a whole number.
     ''' </summary>
     Public Sub getdata()
         ' The database file is looked up in the process's current directory on every call, not in
@@ -85,7 +85,7 @@ Public Class account
         ' opened.
         db = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Directory.GetCurrentDirectory + "\welvibex.mdb;User Id=;Password=;")
         Dim ds As New DataSet
-        da1 = New OleDbDataAdapter("select * from ACCOUNT", db)
+        da1 = New OleDbDataAdapter("select * from ACCOUNT order by AccountNo", db)
         ' Fill opens the closed connection and closes it again by itself. The table label "LEAD"
         ' is not read back; the rows are reached through Tables(0).
         da1.Fill(ds, "LEAD")
@@ -700,9 +700,6 @@ Public Class account
 
             Next
             db.Close()
-            If db.State = ConnectionState.Closed Then
-                db.Open()
-            End If
             ' Rebinding to a fresh read makes the removed rows disappear. From here on str holds
             ' this query for the export.
             str = "select * from ACCOUNT  "
