@@ -507,7 +507,7 @@ Public Class Lead_Home
     End Sub
 
     ''' <summary>
-    ''' Any click on cell content checks the current row's Select box. Clicking never unchecks it.
+    ''' Any click on cell content toggles the current row's Select box.
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
         Try
@@ -519,7 +519,7 @@ Public Class Lead_Home
             'the row number in the grid
             intcount = dgvrowsel.Index
 
-            dgvrowsel.Cells(0).Value = True
+            dgvrowsel.Cells(0).Value = Not (dgvrowsel.Cells(0).Value = True)
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
         End Try

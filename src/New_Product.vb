@@ -74,7 +74,7 @@ Public Class New_Product
     End Sub
 
     ''' <summary>
-    ''' Clicking any cell content ticks the Select box of the current row. It never clears a tick.
+    ''' Clicking any cell content toggles the Select box of the current row.
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
 
@@ -82,7 +82,7 @@ Public Class New_Product
         Dim index As Integer = 0
         d_row = DataGridView1.CurrentRow
         index = d_row.Index
-        d_row.Cells(0).Value = True
+        d_row.Cells(0).Value = Not (d_row.Cells(0).Value = True)
 
     End Sub
 

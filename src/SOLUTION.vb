@@ -73,8 +73,8 @@ Public Class SOLUTION
     End Sub
 
     ''' <summary>
-    ''' A click on any cell's content ticks the Select box of the current row. Nothing here clears
-    ''' the tick, so a row stays selected until the grid is reloaded.
+    ''' A click on any cell's content toggles the Select box of the current row, ticking it when
+    ''' clear and clearing it when ticked.
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
         Dim row As New DataGridViewRow
@@ -82,7 +82,7 @@ Public Class SOLUTION
         row = Me.DataGridView1.CurrentRow
         a = row.Index
         With row
-            .Cells(0).Value = True
+            .Cells(0).Value = Not (.Cells(0).Value = True)
         End With
     End Sub
     Private Sub Label6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

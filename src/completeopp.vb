@@ -236,8 +236,8 @@ Public Class completeopp
     End Sub
 
     ''' <summary>
-    ''' A click on the content of any cell ticks the current row. Nothing here clears a tick, so a
-    ''' second click leaves the row ticked.
+    ''' A click on the content of any cell toggles the current row's tick, so a second click
+    ''' clears it.
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
         Dim count As Integer
@@ -245,6 +245,6 @@ Public Class completeopp
         count = 0
         choose = DataGridView1.CurrentRow
         count = choose.Index
-        choose.Cells(0).Value = True
+        choose.Cells(0).Value = Not (choose.Cells(0).Value = True)
     End Sub
 End Class

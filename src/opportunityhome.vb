@@ -274,7 +274,7 @@ Public Class opportunityhome
     End Sub
 
     ''' <summary>
-    ''' Any content click ticks the current row's Select box; nothing here clears it again.
+    ''' Any content click toggles the current row's Select box.
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
         Dim i As Integer
@@ -282,7 +282,7 @@ Public Class opportunityhome
         i = 0
         dr = DataGridView1.CurrentRow
         i = dr.Index
-        dr.Cells(0).Value = True
+        dr.Cells(0).Value = Not (dr.Cells(0).Value = True)
 
     End Sub
 
