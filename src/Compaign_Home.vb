@@ -927,10 +927,15 @@ Public Class Compaign_Home
 
         db = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Directory.GetCurrentDirectory() & "\welvibex.mdb;User Id=;" & "Password=;")
         ' str holds the last query run on this form. The Last 3 view trims rows only in memory, so
-        ' exporting after it writes every row its query returns.
+        ' the export trims its rows the same way.
         da = New OleDbDataAdapter(str, db)
 
         da.Fill(ds, "CAMPAIGN" & ComboBox5.Text() & "")
+        If ComboBox5.SelectedIndex = 1 Then
+            Do While ds.Tables(0).Rows.Count > 3
+                ds.Tables(0).Rows.RemoveAt(0)
+            Loop
+        End If
 
 
         ' Data rows start at worksheet row 5, and headers go in row 4 on the first pass. For

@@ -397,7 +397,7 @@ Public Class Lead_Home
             Panel_grid.Visible = True
             db.Close()
         ElseIf ComboBox3.SelectedIndex = 1 Then
-            ' Button1 exports the whole LEAD table, not only the three rows shown.
+            ' Button1 exports the three rows shown.
             Button1.Visible = True
             Button11.Visible = True
             Try
@@ -1179,9 +1179,14 @@ Public Class Lead_Home
         db.Open()
         da = New OleDbDataAdapter("select * from LEAD  ", db)
 
-        ' This export always reads the whole LEAD table, including when the screen shows only the
-        ' last three leads.
+        ' This export reads the whole LEAD table and keeps the last three leads when the screen
+        ' shows only those.
         da.Fill(ds, "LEAD" & Me.ComboBox3.Text & "")
+        If ComboBox3.SelectedIndex = 1 Then
+            Do While ds.Tables(0).Rows.Count > 3
+                ds.Tables(0).Rows.RemoveAt(0)
+            Loop
+        End If
 
         '***** to get the dataset into the worksheet*****
         For i As Integer = 5 To ds.Tables(0).Rows.Count + 4

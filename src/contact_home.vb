@@ -1443,8 +1443,8 @@ Public Class contact_home
     End Sub
 
     ''' <summary>
-    ''' Export for the Last 3 view. It writes every CONTACT row with the fixed fifteen-column list,
-    ''' using the same layout as Button5.
+    ''' Export for the Last 3 view. It writes the last three CONTACT rows with the fixed
+    ''' fifteen-column list, using the same layout as Button5.
     ''' </summary>
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         If Miterel.mainform.WindowState = FormWindowState.Minimized Then
@@ -1475,6 +1475,11 @@ Public Class contact_home
         ' The column list sets the sheet's column order; A4 is ContactNo.
         da1 = New OleDb.OleDbDataAdapter("select ContactNo,FirstName,LastName,AccountName,Title,Department,ReportTo,Lead,Phone,Mobile,FaxNo,EmailId,Birthdate,OtherPhone,HomePhone from CONTACT  ", db)
         da1.Fill(ds1, "CONTACT" & ComboBox5.Text & "")
+        If ComboBox5.SelectedIndex = 1 Then
+            Do While ds1.Tables(0).Rows.Count > 3
+                ds1.Tables(0).Rows.RemoveAt(0)
+            Loop
+        End If
         Dim i As Integer, j As Integer
         For i = 5 To ds1.Tables(0).Rows.Count + 4
             For j = 1 To ds1.Tables(0).Columns.Count

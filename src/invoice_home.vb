@@ -734,9 +734,14 @@ Public Class invoice_home
         db = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory & "\welvibex.mdb" & _
        ";User Id=;Password=;")
         ' Re-runs whatever query str last held, not the rows the grid shows. After "Last 3
-        ' Invoices", str is still the full select, so every INVOICE row is exported.
+        ' Invoices", str is still the full select, so the last three rows are kept here.
         da = New OleDb.OleDbDataAdapter(str, db)
         da.Fill(ds, "INVOICE" & ComboBox5.Text & "")
+        If ComboBox5.SelectedIndex = 1 Then
+            Do While ds.Tables(0).Rows.Count > 3
+                ds.Tables(0).Rows.RemoveAt(0)
+            Loop
+        End If
         ' Headers go on worksheet row 4 and data starts at row 5, with Excel's 1-based columns.
         ' For example, 3 rows × 2 columns fills A4:B4 with names and A5:B7 with values. An empty
         ' result skips the loop, so not even the header row is written.

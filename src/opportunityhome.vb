@@ -1003,9 +1003,14 @@ Public Class opportunityhome
         db = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory + "\welvibex.mdb;User Id=;Password=;")
         ' str is shared by the view and report handlers and holds whichever query ran last. The
         ' export re-reads the database with that query instead of copying the grid, so after "Last
-        ' 3 Opportunities" it writes every row the query returns.
+        ' 3 Opportunities" it keeps the last three rows the query returns.
         da = New OleDbDataAdapter(str, db)
         da.Fill(ds, "OPPORTUNITY" & ComboBox5.Text & "")
+        If ComboBox5.SelectedIndex = 1 Then
+            Do While ds.Tables(0).Rows.Count > 3
+                ds.Tables(0).Rows.RemoveAt(0)
+            Loop
+        End If
         Dim i, j As Integer
         ' Sheet row i takes data row i - 5 and sheet column j takes field j - 1. The header goes
         ' on row 4 during the first pass, and the title is already in B2. With 3 rows and 5
