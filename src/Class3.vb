@@ -373,8 +373,11 @@ Public Class Class3
                 cmd.Parameters.AddWithValue("@" & columns(i), boxes(i).Text)
             Next
             cmd.Parameters.AddWithValue("@" & columns(0), boxes(0).Text)
-            cmd.ExecuteNonQuery()
-            MessageBox.Show("Update done", "Message")
+            If cmd.ExecuteNonQuery() > 0 Then
+                MessageBox.Show("Update done", "Message")
+            Else
+                MessageBox.Show("No saved row has this number. Save it first.", "Message")
+            End If
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally

@@ -633,11 +633,12 @@ Public Class Contract
             com.Parameters.AddWithValue("CompanySigneddate", DateTimePicker2.Text)
             com.Parameters.AddWithValue("ContractNo", txtconno.Text)
             Try
-                com.ExecuteNonQuery()
-
-                ' The count from ExecuteNonQuery is not checked, so this message also shows when no
-                ' row has the entered number.
-                MessageBox.Show("Update done", "Message")
+                ' The success message shows only when ExecuteNonQuery reports a changed row.
+                If com.ExecuteNonQuery() > 0 Then
+                    MessageBox.Show("Update done", "Message")
+                Else
+                    MessageBox.Show("No saved contract has this Contract Number. Save it first.", "Message")
+                End If
 
             Catch ex As Exception
                 MessageBox.Show(ex.Message)

@@ -391,8 +391,11 @@ Public Class Leadkalps
             comd.Parameters.AddWithValue("@Country", txtcountry.Text)
             ' This must remain the final parameter because it fills the WHERE placeholder.
             comd.Parameters.AddWithValue("@WhereLeadNo", txtld.Text)
-            comd.ExecuteNonQuery()
-            MessageBox.Show("Update done", "Message")
+            If comd.ExecuteNonQuery() > 0 Then
+                MessageBox.Show("Update done", "Message")
+            Else
+                MessageBox.Show("No saved lead has this Lead Number. Save it first.", "Message")
+            End If
             db.Close()
         End If
     End Sub

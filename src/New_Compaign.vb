@@ -128,8 +128,11 @@ Public Class New_Compaign
         com.Parameters.AddWithValue("?", Me.Txtactcost.Text)
         com.Parameters.AddWithValue("?", Me.Txtcampno.Text)
         Try
-            com.ExecuteNonQuery()
-            MessageBox.Show("Update done", "Message")
+            If com.ExecuteNonQuery() > 0 Then
+                MessageBox.Show("Update done", "Message")
+            Else
+                MessageBox.Show("No saved campaign has this Campaign Number. Save it first.", "Message")
+            End If
         Finally
             db.Close()
         End Try

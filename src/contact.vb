@@ -510,9 +510,13 @@ Partial Public Class contact
             For Each fieldValue As String In New String() {Me.txtfname.Text, Me.lstxt.Text, Me.actxt.Text, Me.titxt.Text, Me.dptxt.Text, Me.rptxt.Text, Me.Cmblead.Text, Me.phtxt.Text, Me.motxt.Text, Me.fatxt.Text, Me.emtxt.Text, Me.mltxt.Text, Me.mctxt.Text, Me.mstxt.Text, Me.mztxt.Text, Me.mlctxt.Text, Me.ottxt.Text, Me.octxt.Text, Me.ostxt.Text, Me.oztxt.Text, Me.ocntxt.Text, Me.destxt.Text, Me.dtp1.Text, Me.asstxt.Text, Me.TextBox1.Text, Me.hptxt.Text, Me.optxt.Text, Txtcontno.Text}
                 cmd.Parameters.AddWithValue("?", fieldValue)
             Next
-            cmd.ExecuteNonQuery()
+            Dim changed As Integer = cmd.ExecuteNonQuery()
             db.Close()
-            MessageBox.Show("Update done", "Message")
+            If changed > 0 Then
+                MessageBox.Show("Update done", "Message")
+            Else
+                MessageBox.Show("No saved contact has this Contact Number. Save it first.", "Message")
+            End If
         Catch ex As Exception
             db.Close()
             MsgBox(ex.Message)

@@ -341,14 +341,18 @@ Public Class new_Document
         com.Parameters.AddWithValue("@TaskNo", Txttno.Text)
 
 
+        Dim changed As Integer
         Try
-            com.ExecuteNonQuery()
+            changed = com.ExecuteNonQuery()
         Finally
             db.Close()
         End Try
-        ' This message appears whatever ExecuteNonQuery returns, including zero rows when no task
-        ' has this number.
-        MessageBox.Show("Update done", "Message")
+        ' The success message shows only when a task has this number.
+        If changed > 0 Then
+            MessageBox.Show("Update done", "Message")
+        Else
+            MessageBox.Show("No saved task has this Task Number. Save it first.", "Message")
+        End If
         db.Close()
 
     End Sub

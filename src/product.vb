@@ -338,8 +338,11 @@ Public Class product
             com8.Parameters.AddWithValue("@Active", Chkactive.Text)
             com8.Parameters.AddWithValue("@ProductNo", txtprno.Text)
             Try
-                com8.ExecuteNonQuery()
-                MessageBox.Show("Update done", "Message")
+                If com8.ExecuteNonQuery() > 0 Then
+                    MessageBox.Show("Update done", "Message")
+                Else
+                    MessageBox.Show("No saved product has this Product Number. Save it first.", "Message")
+                End If
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
             Finally
