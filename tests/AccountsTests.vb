@@ -66,6 +66,8 @@ Public Class AccountsTests
                             form.Cmbtype.Text = "Credit"
                             form.txtphone.Text = "999"
                             form.txtbillcity.Text = "Bree"
+                            Dismissing(Sub() form.Button_change.PerformClick())
+                            Assert.DoesNotContain("Update done", Messages)
                             Dismissing(Sub() form.Button3.PerformClick())
                             Assert.Equal("Bree", Query("select BillingCity from ACCOUNT where AccountNo=5").Rows(0)(0))
 

@@ -87,6 +87,24 @@ Public Class CalendarTests
                         End Sub)
     End Sub
 
+    <Fact>
+    Public Sub SavingANoteEditedFromTheMoreListUpdatesIt()
+        OnFreshDatabase(Sub()
+                            For n As Integer = 1 To 4
+                                Execute("insert into daytab(notedate,notetext,month1,perdate,year1) values (?,?,?,?,?)", month & "/20/" & year, "note " & n, month.ToString, "20", year.ToString)
+                            Next
+                            OpenCalendar()
+                            Dim cal = main_form.c
+                            Raise(cal.DataGridView2.Controls.OfType(Of LinkLabel)().Single(), "OnClick", EventArgs.Empty)
+                            cal.ListBox1.SelectedIndex = 0
+                            Raise(cal.ListBox1, "OnDoubleClick", EventArgs.Empty)
+                            cal.RichTextBox1.Text = "note one"
+                            Dismissing(Sub() cal.Button6.PerformClick())
+                            Dim notes = Query("select notetext from daytab order by noteno").Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString()).ToArray()
+                            Assert.Equal(New String() {"note one", "note 2", "note 3", "note 4"}, notes)
+                        End Sub)
+    End Sub
+
     ''' <summary>Picks a date on the small month calendar, as a click on a day does.</summary>
     Private Sub Pick(ByVal day As Date)
         main_form.c.MonthCalendar1.SetDate(day)

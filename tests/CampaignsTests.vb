@@ -25,6 +25,21 @@ Public Class CampaignsTests
     End Sub
 
     <Fact>
+    Public Sub TheNextNumberFollowsTheHighestNumberWhateverOrderRowsWereSavedIn()
+        OnFreshDatabase(Sub()
+                            Row("CAMPAIGN", 9, "Owner9", "Camp9", "Email", "Planned")
+                            Row("CAMPAIGN", 4, "Owner4", "Camp4", "Email", "Planned")
+                            LogIn()
+                            Navigate(main_form.Button_campaigns)
+                            Raise(new_Compaign_Home.Label7, "OnClick", EventArgs.Empty)
+                            Assert.Equal("10", new_Compaign_Home.Txtaccno.Text)
+                            Choose(new_Compaign_Home.ComboBox_new, 1)
+                            Dismissing(Sub() newcomp.Button13.PerformClick())
+                            Assert.Equal("10", newcomp.Txtcampno.Text)
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ViewReportsEditAndDelete()
         OnFreshDatabase(Sub()
                             FourCampaigns()
@@ -48,6 +63,21 @@ Public Class CampaignsTests
                             Raise(screen.Label1, "OnClick", EventArgs.Empty)
                             Assert.Equal(0L, Query("select count(*) from CAMPAIGN where CampaignNo=2").Rows(0)(0))
                             Assert.Equal("Camp2", Query("select Name from RECYCLEBIN").Rows(0)(0))
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ASecondClickOnASelectBoxUnticksItsRowSoDeleteLeavesIt()
+        OnFreshDatabase(Sub()
+                            FourCampaigns()
+                            Dim grid = new_Compaign_Home.DataGridView1
+                            Choose(new_Compaign_Home.ComboBox5, 0)
+                            For Each index In {2, 1, 1}
+                                Dim box = grid.GetCellDisplayRectangle(0, index, False)
+                                ClickAt(grid, New Point(box.X + box.Width \ 2, box.Y + box.Height \ 2))
+                            Next
+                            Raise(new_Compaign_Home.Label1, "OnClick", EventArgs.Empty)
+                            Assert.Equal(New String() {"1", "2", "4"}, Query("select CampaignNo from CAMPAIGN order by CampaignNo").Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString()).ToArray())
                         End Sub)
     End Sub
 

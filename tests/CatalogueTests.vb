@@ -31,7 +31,7 @@ Public Class CatalogueTests
                             Tick(screen.DataGridView1, 1, "2")
                             Dismissing(Sub() screen.Button6.PerformClick())
                             Assert.Equal(0L, Query("select count(*) from PRODUCT where ProductNo=2").Rows(0)(0))
-                            Assert.Equal(1L, Query("select count(*) from RECYCLEBIN").Rows(0)(0))
+                            Assert.Equal("Item2", Query("select Name from RECYCLEBIN").Rows(0)(0))
                         End Sub)
     End Sub
 

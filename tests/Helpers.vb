@@ -126,6 +126,32 @@ Public Module Helpers
         End Try
     End Sub
 
+    <DllImport("libX11.so.6")> Friend Function XOpenDisplay(ByVal name As IntPtr) As IntPtr
+    End Function
+    <DllImport("libX11.so.6")> Friend Function XFlush(ByVal display As IntPtr) As Integer
+    End Function
+    <DllImport("libXtst.so.6")> Private Function XTestFakeMotionEvent(ByVal display As IntPtr, ByVal screen As Integer, ByVal x As Integer, ByVal y As Integer, ByVal delay As UIntPtr) As Integer
+    End Function
+    <DllImport("libXtst.so.6")> Private Function XTestFakeButtonEvent(ByVal display As IntPtr, ByVal button As UInteger, ByVal press As Boolean, ByVal delay As UIntPtr) As Integer
+    End Function
+
+    ''' <summary>
+    ''' Clicks a point of a control through the X server, as a user's mouse does, and lets the forms
+    ''' handle it for longer than a double click takes, so a next click is a click of its own.
+    ''' </summary>
+    Public Sub ClickAt(ByVal target As Control, ByVal spot As Point)
+        Dim display = XOpenDisplay(IntPtr.Zero)
+        Dim onScreen = target.PointToScreen(spot)
+        XTestFakeMotionEvent(display, -1, onScreen.X, onScreen.Y, UIntPtr.Zero)
+        XTestFakeButtonEvent(display, 1, True, UIntPtr.Zero)
+        XTestFakeButtonEvent(display, 1, False, UIntPtr.Zero)
+        XFlush(display)
+        Dim waited = Stopwatch.StartNew()
+        While waited.ElapsedMilliseconds < SystemInformation.DoubleClickTime + 200
+            Pump()
+        End While
+    End Sub
+
     ''' <summary>Lets the forms handle what is queued for them (Load on Show, timer ticks).</summary>
     Public Sub Pump()
         Application.DoEvents()

@@ -93,28 +93,17 @@ Public Class LayoutTests
 End Class
 ''' <summary>Keys typed through the X server, as a user types them.</summary>
 Public Class TypingTests
-    <DllImport("libX11.so.6")> Private Shared Function XOpenDisplay(ByVal name As IntPtr) As IntPtr
-    End Function
     <DllImport("libX11.so.6")> Private Shared Function XStringToKeysym(ByVal name As String) As IntPtr
     End Function
     <DllImport("libX11.so.6")> Private Shared Function XKeysymToKeycode(ByVal display As IntPtr, ByVal keysym As IntPtr) As Byte
-    End Function
-    <DllImport("libX11.so.6")> Private Shared Function XFlush(ByVal display As IntPtr) As Integer
-    End Function
-    <DllImport("libXtst.so.6")> Private Shared Function XTestFakeMotionEvent(ByVal display As IntPtr, ByVal screen As Integer, ByVal x As Integer, ByVal y As Integer, ByVal delay As UIntPtr) As Integer
-    End Function
-    <DllImport("libXtst.so.6")> Private Shared Function XTestFakeButtonEvent(ByVal display As IntPtr, ByVal button As UInteger, ByVal press As Boolean, ByVal delay As UIntPtr) As Integer
     End Function
     <DllImport("libXtst.so.6")> Private Shared Function XTestFakeKeyEvent(ByVal display As IntPtr, ByVal keycode As UInteger, ByVal press As Boolean, ByVal delay As UIntPtr) As Integer
     End Function
 
     ''' <summary>Clicks a control and types lower-case letters into it through the X server, as a user's mouse and keys do.</summary>
     Private Sub ClickAndType(ByVal box As Control, ByVal letters As String)
+        ClickAt(box, New Point(box.Width \ 2, box.Height \ 2))
         Dim display = XOpenDisplay(IntPtr.Zero)
-        Dim spot = box.PointToScreen(New Point(box.Width \ 2, box.Height \ 2))
-        XTestFakeMotionEvent(display, -1, spot.X, spot.Y, UIntPtr.Zero)
-        XTestFakeButtonEvent(display, 1, True, UIntPtr.Zero)
-        XTestFakeButtonEvent(display, 1, False, UIntPtr.Zero)
         For Each letter In letters
             Dim code = XKeysymToKeycode(display, XStringToKeysym(letter.ToString()))
             XTestFakeKeyEvent(display, code, True, UIntPtr.Zero)

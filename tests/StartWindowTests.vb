@@ -38,6 +38,13 @@ Public Class StartWindowTests
                                 Assert.True(main_form.loginpnl.Visible)
                                 Assert.False(main_form.GroupPanel1.Visible)
                             Next
+                            Execute("delete from login2")
+                            main_form.uidtxt.Text = "anyone"
+                            main_form.pwdtxt.Text = "anything"
+                            Messages.Clear()
+                            Dismissing(Sub() main_form.Button_login.PerformClick())
+                            Assert.Contains("Invalid user name or password", Messages)
+                            Assert.False(main_form.GroupPanel1.Visible)
                         End Sub)
     End Sub
 

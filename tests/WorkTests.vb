@@ -89,6 +89,7 @@ Public Class WorkTests
                             Assert.Contains(Exported(Sub() screen.Button4.PerformClick()), Function(l) l.Contains("Person4"))
                             Choose(screen.ComboBox5, 1)
                             Assert.Equal(New String() {"3", "4", "5"}, Column(screen.DataGridView1, 1).ToArray())
+                            Assert.DoesNotContain(Exported(Sub() screen.Button4.PerformClick()), Function(l) l.Contains("Person2"))
 
                             Choose(screen.ComboBox5, 0)
                             Tick(screen.DataGridView1, 1, "3")
