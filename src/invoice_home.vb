@@ -353,14 +353,9 @@ Public Class invoice_home
         txtcom.BackColor = System.Drawing.Color.White
         txtph.BackColor = System.Drawing.Color.White
         txtmail.BackColor = System.Drawing.Color.White
-        ' getdata replaces db with a new, unopened connection, so the open below applies to that
-        ' new one.
+        ' getdata replaces db with a new, unopened connection, so the one used here is closed first.
         db.Close()
         getdata()
-        If db.State = ConnectionState.Closed Then
-            db.Open()
-        End If
-        db.Close()
     End Sub
 
     Private Sub Button7_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.MouseEnter
