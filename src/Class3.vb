@@ -121,7 +121,7 @@ Public Class Class3
         End Try
     End Function
 
-    Public Function insertdata(ByVal user_name As String) As Boolean
+    Public Function insertdata(ByVal sql As String) As Boolean
         Dim db As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory & "\welvibex.mdb;User Id=;Password=;")
 
         Try
@@ -131,7 +131,7 @@ Public Class Class3
             Dim com As New OleDbCommand
             com.Connection = db
             ' The argument is executed as the SQL statement itself.
-            com.CommandText = user_name
+            com.CommandText = sql
             com.CommandType = CommandType.Text
             no = com.ExecuteNonQuery()
             ' True only when exactly one row changed. Zero rows or several rows both return False.
@@ -149,10 +149,10 @@ Public Class Class3
 
     End Function
 
-    Public Function returndataset(ByVal user_name As String) As DataSet
+    Public Function returndataset(ByVal sql As String) As DataSet
 
         Dim db As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory & "\welvibex.mdb;User Id=;Password=;")
-        Dim da As New OleDbDataAdapter(user_name, db)
+        Dim da As New OleDbDataAdapter(sql, db)
         Dim bld As New OleDbCommandBuilder(da)
         Dim com As New OleDbCommand
         If db.State = ConnectionState.Closed Then
@@ -162,7 +162,7 @@ Public Class Class3
         bld.QuotePrefix = "["
         bld.QuoteSuffix = "]"
         com.Connection = db
-        com.CommandText = user_name
+        com.CommandText = sql
         da.SelectCommand = com
         ' ds1 is shared by the class. Every call resets and refills the same DataSet, so a DataSet
         ' returned earlier shows the newest results, with only the newest query's columns.
@@ -173,9 +173,9 @@ Public Class Class3
         Return ds1
     End Function
 
-    Public Function load1(ByVal user_name As String) As OleDbDataAdapter
+    Public Function load1(ByVal sql As String) As OleDbDataAdapter
         Dim db As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory & "\welvibex.mdb;User Id=;Password=;")
-        Dim da As New OleDbDataAdapter(user_name, db)
+        Dim da As New OleDbDataAdapter(sql, db)
         bld = New OleDbCommandBuilder(da)
         Dim com As New OleDbCommand
         Try
@@ -187,7 +187,7 @@ Public Class Class3
             bld.QuoteSuffix = "]"
 
             com.Connection = db
-            com.CommandText = user_name
+            com.CommandText = sql
             da.SelectCommand = com
             ds1.Reset()
             da.Fill(ds1, "data")
@@ -234,9 +234,9 @@ Public Class Class3
         End Try
     End Function
 
-    Public Function returngrid(ByVal user_name As String) As DataTable
+    Public Function returngrid(ByVal sql As String) As DataTable
         Dim db As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & System.IO.Directory.GetCurrentDirectory & "\welvibex.mdb;User Id=;Password=;")
-        Dim da As New OleDbDataAdapter(user_name, db)
+        Dim da As New OleDbDataAdapter(sql, db)
         Dim bld As New OleDbCommandBuilder(da)
         Dim com As New OleDbCommand
         Try
@@ -247,7 +247,7 @@ Public Class Class3
             bld.QuotePrefix = "["
             bld.QuoteSuffix = "]"
             com.Connection = db
-            com.CommandText = user_name
+            com.CommandText = sql
             da.SelectCommand = com
             ds1.Reset()
             da.Fill(ds1, "data")
