@@ -367,10 +367,7 @@ Public Class Compaign_Home
     ''' it when ticked.
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
-        Dim irow As System.Windows.Forms.DataGridViewRow = New System.Windows.Forms.DataGridViewRow
-        Dim crr As Integer = 0
-        irow = DataGridView1.CurrentRow
-        crr = irow.Index
+        Dim irow As System.Windows.Forms.DataGridViewRow = DataGridView1.CurrentRow
         irow.Cells(0).Value = Not (irow.Cells(0).Value = True)
     End Sub
     Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

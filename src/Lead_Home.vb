@@ -511,14 +511,7 @@ Public Class Lead_Home
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
         Try
-            Dim intcount As Integer
-            Dim dgvrowsel As New DataGridViewRow
-            intcount = 0
-
-            dgvrowsel = DataGridView1.CurrentRow
-            'the row number in the grid
-            intcount = dgvrowsel.Index
-
+            Dim dgvrowsel As DataGridViewRow = DataGridView1.CurrentRow
             dgvrowsel.Cells(0).Value = Not (dgvrowsel.Cells(0).Value = True)
         Catch ex As Exception
             MsgBox(ex.Message.ToString)

@@ -78,10 +78,7 @@ Public Class New_Product
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
 
-        Dim d_row As New DataGridViewRow
-        Dim index As Integer = 0
-        d_row = DataGridView1.CurrentRow
-        index = d_row.Index
+        Dim d_row As DataGridViewRow = DataGridView1.CurrentRow
         d_row.Cells(0).Value = Not (d_row.Cells(0).Value = True)
 
     End Sub

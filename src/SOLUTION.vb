@@ -77,10 +77,7 @@ Public Class SOLUTION
     ''' clear and clearing it when ticked.
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
-        Dim row As New DataGridViewRow
-        Dim a As Integer = 0
-        row = Me.DataGridView1.CurrentRow
-        a = row.Index
+        Dim row As DataGridViewRow = Me.DataGridView1.CurrentRow
         With row
             .Cells(0).Value = Not (.Cells(0).Value = True)
         End With

@@ -240,11 +240,7 @@ Public Class completeopp
     ''' clears it.
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
-        Dim count As Integer
-        Dim choose As New DataGridViewRow
-        count = 0
-        choose = DataGridView1.CurrentRow
-        count = choose.Index
+        Dim choose As DataGridViewRow = DataGridView1.CurrentRow
         choose.Cells(0).Value = Not (choose.Cells(0).Value = True)
     End Sub
 End Class

@@ -59,7 +59,7 @@ Public Class new_Document
             ' The next number is the first column of the last row in TaskNo order plus one, so the
             ' largest number. A last row of 7 gives 8. Integer.Parse throws if that column is not
             ' integer text.
-            Me.Txttno.Text = DirectCast(Integer.Parse(ds2.Tables(0).Rows(count - 1).Item(0)) + 1, Integer).ToString
+            Me.Txttno.Text = (Integer.Parse(ds2.Tables(0).Rows(count - 1).Item(0)) + 1).ToString
         End If
 
     End Sub
@@ -498,7 +498,7 @@ Public Class new_Document
         If (count = 0) Then
             Me.Txttno.Text = 1
         Else
-            Me.Txttno.Text = DirectCast(Integer.Parse(ds2.Tables(0).Rows(count - 1).Item(0)) + 1, Integer).ToString
+            Me.Txttno.Text = (Integer.Parse(ds2.Tables(0).Rows(count - 1).Item(0)) + 1).ToString
         End If
 
         Txtassigto.Text = ""

@@ -277,11 +277,7 @@ Public Class opportunityhome
     ''' Any content click toggles the current row's Select box.
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
-        Dim i As Integer
-        Dim dr As DataGridViewRow = New DataGridViewRow
-        i = 0
-        dr = DataGridView1.CurrentRow
-        i = dr.Index
+        Dim dr As DataGridViewRow = DataGridView1.CurrentRow
         dr.Cells(0).Value = Not (dr.Cells(0).Value = True)
 
     End Sub
