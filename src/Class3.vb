@@ -373,16 +373,31 @@ Public Class Class3
                 cmd.Parameters.AddWithValue("@" & columns(i), boxes(i).Text)
             Next
             cmd.Parameters.AddWithValue("@" & columns(0), boxes(0).Text)
-            If cmd.ExecuteNonQuery() > 0 Then
-                MessageBox.Show("Update done", "Message")
-            Else
-                MessageBox.Show("No saved row has this number. Save it first.", "Message")
-            End If
+            tellupdate(cmd.ExecuteNonQuery(), "No saved row has this number.")
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
             db.Close()
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' After an update that changed the given number of rows: "Update done", or when none changed,
+    ''' missing (that no saved row has the number) and a prompt to save first.
+    ''' </summary>
+    Public Sub tellupdate(ByVal changed As Integer, ByVal missing As String)
+        If changed > 0 Then
+            MessageBox.Show("Update done", "Message")
+        Else
+            MessageBox.Show(missing & " Save it first.", "Message")
+        End If
+    End Sub
+
+    ''' <summary>Drops all but the last three rows of table, as the Last 3 views show them.</summary>
+    Public Sub lastthree(ByVal table As DataTable)
+        Do While table.Rows.Count > 3
+            table.Rows.RemoveAt(0)
+        Loop
     End Sub
 
     Private Sub Class3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -928,11 +928,7 @@ Public Class Compaign_Home
         da = New OleDbDataAdapter(str, db)
 
         da.Fill(ds, "CAMPAIGN" & ComboBox5.Text() & "")
-        If ComboBox5.SelectedIndex = 1 Then
-            Do While ds.Tables(0).Rows.Count > 3
-                ds.Tables(0).Rows.RemoveAt(0)
-            Loop
-        End If
+        If ComboBox5.SelectedIndex = 1 Then obj.lastthree(ds.Tables(0))
 
 
         ' Data rows start at worksheet row 5, and headers go in row 4 on the first pass. For

@@ -634,11 +634,7 @@ Public Class Contract
             com.Parameters.AddWithValue("ContractNo", txtconno.Text)
             Try
                 ' The success message shows only when ExecuteNonQuery reports a changed row.
-                If com.ExecuteNonQuery() > 0 Then
-                    MessageBox.Show("Update done", "Message")
-                Else
-                    MessageBox.Show("No saved contract has this Contract Number. Save it first.", "Message")
-                End If
+                obj.tellupdate(com.ExecuteNonQuery(), "No saved contract has this Contract Number.")
 
             Catch ex As Exception
                 MessageBox.Show(ex.Message)

@@ -1175,11 +1175,7 @@ Public Class Lead_Home
         ' This export reads the whole LEAD table and keeps the last three leads when the screen
         ' shows only those.
         da.Fill(ds, "LEAD" & Me.ComboBox3.Text & "")
-        If ComboBox3.SelectedIndex = 1 Then
-            Do While ds.Tables(0).Rows.Count > 3
-                ds.Tables(0).Rows.RemoveAt(0)
-            Loop
-        End If
+        If ComboBox3.SelectedIndex = 1 Then obj.lastthree(ds.Tables(0))
 
         '***** to get the dataset into the worksheet*****
         For i As Integer = 5 To ds.Tables(0).Rows.Count + 4

@@ -391,11 +391,7 @@ Public Class Leadkalps
             comd.Parameters.AddWithValue("@Country", txtcountry.Text)
             ' This must remain the final parameter because it fills the WHERE placeholder.
             comd.Parameters.AddWithValue("@WhereLeadNo", txtld.Text)
-            If comd.ExecuteNonQuery() > 0 Then
-                MessageBox.Show("Update done", "Message")
-            Else
-                MessageBox.Show("No saved lead has this Lead Number. Save it first.", "Message")
-            End If
+            obj.tellupdate(comd.ExecuteNonQuery(), "No saved lead has this Lead Number.")
             db.Close()
         End If
     End Sub

@@ -543,11 +543,7 @@ Public Class New_Account
                 com1.Parameters.AddWithValue("?", value)
             Next
             ' The success message shows only when ExecuteNonQuery reports a changed row.
-            If com1.ExecuteNonQuery() > 0 Then
-                MessageBox.Show("Update done", "Message")
-            Else
-                MessageBox.Show("No saved account has this Account Number. Save it first.", "Message")
-            End If
+            obj.tellupdate(com1.ExecuteNonQuery(), "No saved account has this Account Number.")
             db.Close()
         End If
 

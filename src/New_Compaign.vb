@@ -128,11 +128,7 @@ Public Class New_Compaign
         com.Parameters.AddWithValue("?", Me.Txtactcost.Text)
         com.Parameters.AddWithValue("?", Me.Txtcampno.Text)
         Try
-            If com.ExecuteNonQuery() > 0 Then
-                MessageBox.Show("Update done", "Message")
-            Else
-                MessageBox.Show("No saved campaign has this Campaign Number. Save it first.", "Message")
-            End If
+            obj.tellupdate(com.ExecuteNonQuery(), "No saved campaign has this Campaign Number.")
         Finally
             db.Close()
         End Try

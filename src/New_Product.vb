@@ -750,11 +750,7 @@ Public Class New_Product
         ' the export trims its rows the same way.
         adp11 = New OleDbDataAdapter(str, db)
         adp11.Fill(ds11, "PRODUCT" + ComboBox5.Text + "")
-        If ComboBox5.SelectedIndex = 1 Then
-            Do While ds11.Tables(0).Rows.Count > 3
-                ds11.Tables(0).Rows.RemoveAt(0)
-            Loop
-        End If
+        If ComboBox5.SelectedIndex = 1 Then obj.lastthree(ds11.Tables(0))
 
         ' Each data row i is written to sheet row i + 5, and the column names go on row 4 on the
         ' first pass. For example, 3 rows give a header on row 4 and data on rows 5 to 7. An empty

@@ -862,11 +862,7 @@ Public Class SOLUTION
 
         ' The table name is only a label here. The data is read back through Tables(0).
         com.Fill(da, "SOLUTION" + ComboBox1.Text + "")
-        If ComboBox1.SelectedIndex = 1 Then
-            Do While da.Tables(0).Rows.Count > 3
-                da.Tables(0).Rows.RemoveAt(0)
-            Loop
-        End If
+        If ComboBox1.SelectedIndex = 1 Then obj.lastthree(da.Tables(0))
 
         For i As Integer = 5 To da.Tables(0).Rows.Count() + 4
             For j As Integer = 1 To da.Tables(0).Columns.Count

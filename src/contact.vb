@@ -512,11 +512,7 @@ Partial Public Class contact
             Next
             Dim changed As Integer = cmd.ExecuteNonQuery()
             db.Close()
-            If changed > 0 Then
-                MessageBox.Show("Update done", "Message")
-            Else
-                MessageBox.Show("No saved contact has this Contact Number. Save it first.", "Message")
-            End If
+            obj.tellupdate(changed, "No saved contact has this Contact Number.")
         Catch ex As Exception
             db.Close()
             MsgBox(ex.Message)

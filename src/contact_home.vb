@@ -1475,11 +1475,7 @@ Public Class contact_home
         ' The column list sets the sheet's column order; A4 is ContactNo.
         da1 = New OleDb.OleDbDataAdapter("select ContactNo,FirstName,LastName,AccountName,Title,Department,ReportTo,Lead,Phone,Mobile,FaxNo,EmailId,Birthdate,OtherPhone,HomePhone from CONTACT  ", db)
         da1.Fill(ds1, "CONTACT" & ComboBox5.Text & "")
-        If ComboBox5.SelectedIndex = 1 Then
-            Do While ds1.Tables(0).Rows.Count > 3
-                ds1.Tables(0).Rows.RemoveAt(0)
-            Loop
-        End If
+        If ComboBox5.SelectedIndex = 1 Then obj.lastthree(ds1.Tables(0))
         Dim i As Integer, j As Integer
         For i = 5 To ds1.Tables(0).Rows.Count + 4
             For j = 1 To ds1.Tables(0).Columns.Count

@@ -732,11 +732,7 @@ Public Class invoice_home
         ' Invoices", str is still the full select, so the last three rows are kept here.
         da = New OleDb.OleDbDataAdapter(str, db)
         da.Fill(ds, "INVOICE" & ComboBox5.Text & "")
-        If ComboBox5.SelectedIndex = 1 Then
-            Do While ds.Tables(0).Rows.Count > 3
-                ds.Tables(0).Rows.RemoveAt(0)
-            Loop
-        End If
+        If ComboBox5.SelectedIndex = 1 Then obj.lastthree(ds.Tables(0))
         ' Headers go on worksheet row 4 and data starts at row 5, with Excel's 1-based columns.
         ' For example, 3 rows × 2 columns fills A4:B4 with names and A5:B7 with values. An empty
         ' result skips the loop, so not even the header row is written.

@@ -348,11 +348,7 @@ Public Class new_Document
             db.Close()
         End Try
         ' The success message shows only when a task has this number.
-        If changed > 0 Then
-            MessageBox.Show("Update done", "Message")
-        Else
-            MessageBox.Show("No saved task has this Task Number. Save it first.", "Message")
-        End If
+        obj.tellupdate(changed, "No saved task has this Task Number.")
         db.Close()
 
     End Sub

@@ -1002,11 +1002,7 @@ Public Class opportunityhome
         ' 3 Opportunities" it keeps the last three rows the query returns.
         da = New OleDbDataAdapter(str, db)
         da.Fill(ds, "OPPORTUNITY" & ComboBox5.Text & "")
-        If ComboBox5.SelectedIndex = 1 Then
-            Do While ds.Tables(0).Rows.Count > 3
-                ds.Tables(0).Rows.RemoveAt(0)
-            Loop
-        End If
+        If ComboBox5.SelectedIndex = 1 Then Class3.lastthree(ds.Tables(0))
         Dim i, j As Integer
         ' Sheet row i takes data row i - 5 and sheet column j takes field j - 1. The header goes
         ' on row 4 during the first pass, and the title is already in B2. With 3 rows and 5

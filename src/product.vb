@@ -338,11 +338,7 @@ Public Class product
             com8.Parameters.AddWithValue("@Active", Chkactive.Text)
             com8.Parameters.AddWithValue("@ProductNo", txtprno.Text)
             Try
-                If com8.ExecuteNonQuery() > 0 Then
-                    MessageBox.Show("Update done", "Message")
-                Else
-                    MessageBox.Show("No saved product has this Product Number. Save it first.", "Message")
-                End If
+                obj.tellupdate(com8.ExecuteNonQuery(), "No saved product has this Product Number.")
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
             Finally

@@ -671,11 +671,7 @@ Public Class task_home
         db = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Directory.GetCurrentDirectory() & "\welvibex.mdb;User Id=;Password=;")
         da = New OleDbDataAdapter(str, db)
         da.Fill(a, "TASK" + ComboBox5.Text + "")
-        If ComboBox5.SelectedIndex = 1 Then
-            Do While a.Tables(0).Rows.Count > 3
-                a.Tables(0).Rows.RemoveAt(0)
-            Loop
-        End If
+        If ComboBox5.SelectedIndex = 1 Then obj.lastthree(a.Tables(0))
         ' Excel cells are 1-based. Headers go on row 4, table row r goes on sheet row r + 5, and
         ' table column c goes on sheet column c + 1. Three rows fill sheet rows 5 to 7, below the
         ' title at B2.
