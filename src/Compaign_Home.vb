@@ -623,11 +623,12 @@ Public Class Compaign_Home
                 mainModule.prod.FormBorderStyle = Windows.Forms.FormBorderStyle.None
             End If
         ElseIf ComboBox_new.SelectedIndex = 1 Then
-            ' Unlike the other entries, newcomp is reused rather than recreated, so the edit
-            ' handler fills the same instance this shows.
+            ' Unlike the other entries, newcomp is reused, and recreated only once closed, so the
+            ' edit handler fills the same instance this shows.
             If mainModule.newcomp.Visible = True Then
                 mainModule.newcomp.BringToFront()
             Else
+                If mainModule.newcomp.IsDisposed Then mainModule.newcomp = New New_Compaign
                 mainModule.newcomp.Location = New Drawing.Point(0, 0)
                 mainModule.newcomp.Height = 500
                 mainModule.newcomp.Width = 826

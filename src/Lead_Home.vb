@@ -613,7 +613,8 @@ Public Class Lead_Home
             If newcomp.Visible Then
                 newcomp.BringToFront()
             Else
-                ' The campaign form is the existing newcomp instance, never created anew here.
+                ' The campaign form is the existing newcomp instance, created anew only once closed.
+                If newcomp.IsDisposed Then newcomp = New New_Compaign
                 newcomp.Location = New Point(0, 0)
                 newcomp.Height = 500
                 newcomp.Width = 826

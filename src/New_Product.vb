@@ -207,6 +207,7 @@ Public Class New_Product
             If newcomp.Visible = True Then
                 newcomp.BringToFront()
             Else
+                If newcomp.IsDisposed Then newcomp = New New_Compaign
                 newcomp.Location = New Point(0, 0)
                 newcomp.Height = 500
                 newcomp.Width = 826

@@ -447,7 +447,7 @@ Public Class account
     ''' <summary>
     ''' Opens the screen picked in "Create New". Most branches bring an already visible form to the
     ''' front and otherwise build a new instance. The Campaigns branch reuses the existing
-    ''' mainModule.newcomp instance. The Accounts branch always builds a fresh New_Account and sets
+    ''' mainModule.newcomp instance until it is closed. The Accounts branch always builds a fresh New_Account and sets
     ''' acglobal to 0.
     ''' </summary>
     Private Sub ComboBox_new_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_new.SelectedIndexChanged
@@ -473,6 +473,7 @@ Public Class account
             If mainModule.newcomp.Visible = True Then
                 mainModule.newcomp.BringToFront()
             Else
+                If mainModule.newcomp.IsDisposed Then mainModule.newcomp = New New_Compaign
                 mainModule.newcomp.Location = New Point(0, 0)
                 mainModule.newcomp.Height = 500
                 mainModule.newcomp.Width = 826

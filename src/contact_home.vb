@@ -739,8 +739,8 @@ Public Class contact_home
             If newcomp.Visible = True Then
                 newcomp.BringToFront()
             Else
-                ' This branch does not create an instance, so newcomp must already hold a form
-                ' that has not been disposed.
+                ' A closed (disposed) campaign form is replaced by a new one; a hidden one is reused.
+                If newcomp.IsDisposed Then newcomp = New New_Compaign
                 newcomp.Location = New Point(0, 0)
                 newcomp.Height = 500
                 newcomp.Width = 826

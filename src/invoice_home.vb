@@ -49,10 +49,11 @@ Public Class invoice_home
             End If
         Else
             If ComboBox_new.SelectedIndex = 1 Then
-                ' Campaigns reuses the existing newcomp instance instead of creating a new form.
+                ' Campaigns reuses the existing newcomp instance, and makes a new form only once closed.
                 If newcomp.Visible = True Then
                     newcomp.BringToFront()
                 Else
+                    If newcomp.IsDisposed Then newcomp = New New_Compaign
                     newcomp.Location = New Point(0, 0)
                     newcomp.Height = 500
                     newcomp.Width = 826

@@ -557,10 +557,11 @@ Public Class opportunityhome
                 prod.FormBorderStyle = windows.Forms.FormBorderStyle.None
             End If
         ElseIf ComboBox_new.SelectedIndex = 1 Then
-            ' This branch reuses the existing newcomp instance instead of creating a new one.
+            ' This branch reuses the existing newcomp instance, and makes a new one only once closed.
             If newcomp.Visible = True Then
                 newcomp.BringToFront()
             Else
+                If newcomp.IsDisposed Then newcomp = New New_Compaign
                 newcomp.Location = New Point(0, 0)
                 newcomp.Height = 500
                 newcomp.Width = 826

@@ -26,7 +26,7 @@ Public Class task_home
         ' Indexes follow the order of ComboBox_new.Items, from 0 Products to 10 Documents, so
         ' reordering that list changes which form opens. A visible form is brought forward;
         ' otherwise a new instance is created. Index 1 is the exception: it shows the existing
-        ' newcomp object. Index 4 always creates a new account form.
+        ' newcomp object unless it was closed. Index 4 always creates a new account form.
         If ComboBox_new.SelectedIndex = 0 Then
             If prod.Visible Then
                 prod.BringToFront()
@@ -48,6 +48,7 @@ Public Class task_home
                 If newcomp.Visible Then
                     newcomp.BringToFront()
                 Else
+                    If newcomp.IsDisposed Then newcomp = New New_Compaign
                     newcomp.Location = New Point(0, 0)
                     newcomp.Height = 500
                     newcomp.Width = 826

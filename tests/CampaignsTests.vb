@@ -25,6 +25,22 @@ Public Class CampaignsTests
     End Sub
 
     <Fact>
+    Public Sub TheCampaignFormOpensAgainFromTheNewListsAfterItWasClosed()
+        OnFreshDatabase(Sub()
+                            LogIn()
+                            Navigate(main_form.Button_products)
+                            Choose(New_product1.ComboBox_new, 1)
+                            newcomp.Close()
+                            Choose(New_product1.ComboBox_new, 1)
+                            Assert.True(newcomp.Visible)
+                            Navigate(main_form.Button_solutions)
+                            newcomp.Close()
+                            Choose(SOLUTION_form.ComboBox_new, 1)
+                            Assert.True(newcomp.Visible)
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TheNextNumberFollowsTheHighestNumberWhateverOrderRowsWereSavedIn()
         OnFreshDatabase(Sub()
                             Row("CAMPAIGN", 9, "Owner9", "Camp9", "Email", "Planned")
