@@ -496,7 +496,7 @@ Public Class invoice_home
                     ' DeleteDate is stored as text in the current culture's short date format.
                     command3.Parameters.AddWithValue("?", Today.Date.ToShortDateString)
                     command3.ExecuteNonQuery()
-                    command3 = New OleDb.OleDbCommand("insert into INVOICE(Orderno,Accown,Accname,Acccode,Orderda,Status,Industry,Phone,Mob,Fax,Email,Website,Billadd,Billzip,Shipadd,Shipzip,Item,Unitprice,Qty,Taxrate,Subtotal) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", db)
+                    command3 = New OleDb.OleDbCommand("insert into INVOICE_HOME(Orderno,Accown,Accname,Acccode,Orderda,Status,Industry,Phone,Mob,Fax,Email,Website,Billadd,Billzip,Shipadd,Shipzip,Item,Unitprice,Qty,Taxrate,Subtotal) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", db)
                     ' Cells 1 to 21 supply the 21 listed columns in order.
                     For n As Integer = 1 To 21
                         command3.Parameters.AddWithValue("?", "" & row.Cells(n).Value)

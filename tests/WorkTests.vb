@@ -63,6 +63,7 @@ Public Class WorkTests
                             Dismissing(Sub() screen.Button3.PerformClick())
                             Assert.Equal(0L, Query("select count(*) from INVOICE where Orderno=2").Rows(0)(0))
                             Assert.Equal("Owner2", Query("select Name from RECYCLEBIN").Rows(0)(0))
+                            Assert.Equal("Firm2", Query("select Accname from INVOICE_HOME where Orderno=2").Rows(0)(0))
                         End Sub)
     End Sub
 
