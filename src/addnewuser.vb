@@ -40,7 +40,9 @@ Public Class addnewuser
                 cmddb = New OleDbCommand("INSERT INTO multiuser values(?,?,?,?,?,?,?)", db)
                 cmddb.Parameters.AddWithValue("?", txt_username.Text)
                 cmddb.Parameters.AddWithValue("?", txtname.Text)
-                cmddb.Parameters.AddWithValue("?", txt_password.Text)
+                ' The password is kept as a salted PBKDF2 hash, Base64 salt and hash joined by ":".
+                Dim hash As New System.Security.Cryptography.Rfc2898DeriveBytes(txt_password.Text, 16, 10000)
+                cmddb.Parameters.AddWithValue("?", Convert.ToBase64String(hash.Salt) & ":" & Convert.ToBase64String(hash.GetBytes(32)))
                 cmddb.Parameters.AddWithValue("?", txtcountry.Text)
                 cmddb.Parameters.AddWithValue("?", cmbprofile.SelectedItem.ToString)
                 cmddb.Parameters.AddWithValue("?", cmbrole.SelectedItem.ToString)

@@ -225,6 +225,8 @@ Public Class CatalogueTests
                                 Dismissing(Sub() form.btnsave.PerformClick())
                             Next
                             Assert.Equal(4L, Query("select count(*) from multiuser").Rows(0)(0))
+                            Dim stored = CStr(Query("select Pass from multiuser").Rows(0)(0)).Split(":"c)
+                            Assert.Equal(stored(1), Convert.ToBase64String(New System.Security.Cryptography.Rfc2898DeriveBytes("pw", Convert.FromBase64String(stored(0)), 10000).GetBytes(32)))
                             Assert.Equal(True, Query("select Active from multiuser").Rows(0)(0))
                             Assert.True(form.lblmessage.Visible)
                             Assert.Equal("No more user can be created", form.lblmessage.Text)
