@@ -170,6 +170,16 @@ Namespace Global.System.Data.OleDb
             Return New OleDbParameter
         End Function
 
+        ''' <summary>As in the provider, a disposed command lets go of its parameters, text and connection.</summary>
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing Then
+                values.Clear()
+                CommandText = ""
+                conn = Nothing
+            End If
+            MyBase.Dispose(disposing)
+        End Sub
+
         ''' <summary>The SQLite command for this text: Jet's "delete *" dropped, each "?" bound by position.</summary>
         Private Function ToSqlite() As SqliteCommand
             If conn Is Nothing OrElse conn.State <> ConnectionState.Open Then Throw New InvalidOperationException("ExecuteReader requires an open and available Connection. The connection's current state is Closed.")

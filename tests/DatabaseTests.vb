@@ -18,4 +18,18 @@ Public Class DatabaseTests
                             Assert.Equal("2", screen.txtfn.Text)
                         End Sub)
     End Sub
+
+    <Fact>
+    Public Sub OneHelperDeletesByNumberTwice()
+        OnFreshDatabase(Sub()
+                            Row("PRODUCT", 1, "Chair")
+                            Row("PRODUCT", 2, "Desk")
+                            Dim helper As New Class3
+                            Dismissing(Sub()
+                                           Assert.Equal(1, helper.delete("delete from PRODUCT where ProductNo = ?", 1))
+                                           Assert.Equal(1, helper.delete("delete from PRODUCT where ProductNo = ?", 2))
+                                       End Sub)
+                            Assert.Equal(0L, Query("select count(*) from PRODUCT").Rows(0)(0))
+                        End Sub)
+    End Sub
 End Class
